@@ -1,0 +1,323 @@
+Partial Class FormMlgList
+    Inherits IxteTo.FormCss
+
+    'Form 重写 Dispose 以清理组件列表。
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents b_select As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Grid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GV As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents id As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents start1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents arrive1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents mlg As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents b_refurbish As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents b_exit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents b_delete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents b_edit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents b_add As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents t_dep As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents t_des As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents t_mlg As DevExpress.XtraEditors.CalcEdit
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。  
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormMlgList))
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl
+        Me.t_mlg = New DevExpress.XtraEditors.CalcEdit
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.t_des = New DevExpress.XtraEditors.TextEdit
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.b_select = New DevExpress.XtraEditors.SimpleButton
+        Me.t_dep = New DevExpress.XtraEditors.TextEdit
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Grid = New DevExpress.XtraGrid.GridControl
+        Me.GV = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.id = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.start1 = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.arrive1 = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.mlg = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl
+        Me.b_refurbish = New DevExpress.XtraEditors.SimpleButton
+        Me.b_exit = New DevExpress.XtraEditors.SimpleButton
+        Me.b_delete = New DevExpress.XtraEditors.SimpleButton
+        Me.b_edit = New DevExpress.XtraEditors.SimpleButton
+        Me.b_add = New DevExpress.XtraEditors.SimpleButton
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.t_mlg.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.t_des.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.t_dep.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Grid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Appearance.BorderColor = System.Drawing.Color.LightSteelBlue
+        Me.GroupControl1.Appearance.Options.UseBorderColor = True
+        Me.GroupControl1.Controls.Add(Me.t_mlg)
+        Me.GroupControl1.Controls.Add(Me.Label1)
+        Me.GroupControl1.Controls.Add(Me.t_des)
+        Me.GroupControl1.Controls.Add(Me.Label3)
+        Me.GroupControl1.Controls.Add(Me.b_select)
+        Me.GroupControl1.Controls.Add(Me.t_dep)
+        Me.GroupControl1.Controls.Add(Me.Label2)
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GroupControl1.LookAndFeel.UseWindowsXPTheme = False
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(408, 48)
+        Me.GroupControl1.TabIndex = 6
+        Me.GroupControl1.Text = "查询条件"
+        '
+        't_mlg
+        '
+        Me.t_mlg.Location = New System.Drawing.Point(280, 16)
+        Me.t_mlg.Name = "t_mlg"
+        Me.t_mlg.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.t_mlg.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.t_mlg.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.t_mlg.Properties.LookAndFeel.UseWindowsXPTheme = False
+        Me.t_mlg.Size = New System.Drawing.Size(56, 21)
+        Me.t_mlg.TabIndex = 9
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(240, 24)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(48, 16)
+        Me.Label1.TabIndex = 8
+        Me.Label1.Text = "里程："
+        '
+        't_des
+        '
+        Me.t_des.EditValue = ""
+        Me.t_des.Location = New System.Drawing.Point(56, 16)
+        Me.t_des.Name = "t_des"
+        Me.t_des.Properties.Appearance.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.t_des.Properties.Appearance.Options.UseFont = True
+        Me.t_des.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.t_des.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.t_des.Properties.LookAndFeel.UseWindowsXPTheme = False
+        Me.t_des.Size = New System.Drawing.Size(64, 20)
+        Me.t_des.TabIndex = 0
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(8, 24)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(72, 16)
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = "始发地："
+        '
+        'b_select
+        '
+        Me.b_select.Image = CType(resources.GetObject("b_select.Image"), System.Drawing.Image)
+        Me.b_select.Location = New System.Drawing.Point(344, 16)
+        Me.b_select.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_select.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_select.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_select.Name = "b_select"
+        Me.b_select.Size = New System.Drawing.Size(56, 23)
+        Me.b_select.TabIndex = 4
+        Me.b_select.Text = "查询"
+        '
+        't_dep
+        '
+        Me.t_dep.EditValue = ""
+        Me.t_dep.Location = New System.Drawing.Point(168, 16)
+        Me.t_dep.Name = "t_dep"
+        Me.t_dep.Properties.Appearance.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.t_dep.Properties.Appearance.Options.UseFont = True
+        Me.t_dep.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.t_dep.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.t_dep.Properties.LookAndFeel.UseWindowsXPTheme = False
+        Me.t_dep.Size = New System.Drawing.Size(72, 20)
+        Me.t_dep.TabIndex = 3
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(120, 24)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(72, 16)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "目的地："
+        '
+        'Grid
+        '
+        Me.Grid.EmbeddedNavigator.Name = ""
+        Me.Grid.Location = New System.Drawing.Point(0, 48)
+        Me.Grid.MainView = Me.GV
+        Me.Grid.Name = "Grid"
+        Me.Grid.Size = New System.Drawing.Size(408, 272)
+        Me.Grid.TabIndex = 15
+        Me.Grid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GV})
+        '
+        'GV
+        '
+        Me.GV.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.GV.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.id, Me.start1, Me.arrive1, Me.mlg})
+        Me.GV.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowSelect
+        Me.GV.GridControl = Me.Grid
+        Me.GV.Name = "GV"
+        Me.GV.OptionsBehavior.Editable = False
+        Me.GV.OptionsCustomization.AllowFilter = False
+        Me.GV.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GV.OptionsSelection.MultiSelect = True
+        Me.GV.OptionsView.ColumnAutoWidth = False
+        Me.GV.OptionsView.ShowFooter = True
+        Me.GV.OptionsView.ShowGroupPanel = False
+        Me.GV.PaintStyleName = "Skin"
+        '
+        'id
+        '
+        Me.id.Caption = "id"
+        Me.id.FieldName = "id"
+        Me.id.Name = "id"
+        Me.id.Width = 20
+        '
+        'start1
+        '
+        Me.start1.Caption = "始发地"
+        Me.start1.FieldName = "start"
+        Me.start1.Name = "start1"
+        Me.start1.Visible = True
+        Me.start1.VisibleIndex = 0
+        Me.start1.Width = 112
+        '
+        'arrive1
+        '
+        Me.arrive1.Caption = "目的地"
+        Me.arrive1.FieldName = "arrive"
+        Me.arrive1.Name = "arrive1"
+        Me.arrive1.Visible = True
+        Me.arrive1.VisibleIndex = 1
+        Me.arrive1.Width = 114
+        '
+        'mlg
+        '
+        Me.mlg.Caption = "里程Km"
+        Me.mlg.FieldName = "mlg"
+        Me.mlg.Name = "mlg"
+        Me.mlg.Visible = True
+        Me.mlg.VisibleIndex = 2
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.Appearance.BorderColor = System.Drawing.Color.LightSteelBlue
+        Me.GroupControl2.Appearance.Options.UseBorderColor = True
+        Me.GroupControl2.Controls.Add(Me.b_refurbish)
+        Me.GroupControl2.Controls.Add(Me.b_exit)
+        Me.GroupControl2.Controls.Add(Me.b_delete)
+        Me.GroupControl2.Controls.Add(Me.b_edit)
+        Me.GroupControl2.Controls.Add(Me.b_add)
+        Me.GroupControl2.Location = New System.Drawing.Point(0, 328)
+        Me.GroupControl2.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GroupControl2.LookAndFeel.UseWindowsXPTheme = False
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(408, 48)
+        Me.GroupControl2.TabIndex = 19
+        Me.GroupControl2.Text = "操作"
+        '
+        'b_refurbish
+        '
+        Me.b_refurbish.Image = CType(resources.GetObject("b_refurbish.Image"), System.Drawing.Image)
+        Me.b_refurbish.Location = New System.Drawing.Point(176, 16)
+        Me.b_refurbish.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_refurbish.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_refurbish.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_refurbish.Name = "b_refurbish"
+        Me.b_refurbish.Size = New System.Drawing.Size(64, 23)
+        Me.b_refurbish.TabIndex = 9
+        Me.b_refurbish.Text = "刷新"
+        '
+        'b_exit
+        '
+        Me.b_exit.Image = CType(resources.GetObject("b_exit.Image"), System.Drawing.Image)
+        Me.b_exit.Location = New System.Drawing.Point(320, 16)
+        Me.b_exit.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_exit.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_exit.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_exit.Name = "b_exit"
+        Me.b_exit.Size = New System.Drawing.Size(64, 23)
+        Me.b_exit.TabIndex = 8
+        Me.b_exit.Text = "退出"
+        '
+        'b_delete
+        '
+        Me.b_delete.Image = CType(resources.GetObject("b_delete.Image"), System.Drawing.Image)
+        Me.b_delete.Location = New System.Drawing.Point(248, 16)
+        Me.b_delete.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_delete.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_delete.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_delete.Name = "b_delete"
+        Me.b_delete.Size = New System.Drawing.Size(64, 23)
+        Me.b_delete.TabIndex = 7
+        Me.b_delete.Text = "删除"
+        '
+        'b_edit
+        '
+        Me.b_edit.Image = CType(resources.GetObject("b_edit.Image"), System.Drawing.Image)
+        Me.b_edit.Location = New System.Drawing.Point(104, 16)
+        Me.b_edit.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_edit.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_edit.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_edit.Name = "b_edit"
+        Me.b_edit.Size = New System.Drawing.Size(64, 23)
+        Me.b_edit.TabIndex = 6
+        Me.b_edit.Text = "修改"
+        '
+        'b_add
+        '
+        Me.b_add.Image = CType(resources.GetObject("b_add.Image"), System.Drawing.Image)
+        Me.b_add.Location = New System.Drawing.Point(32, 16)
+        Me.b_add.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.b_add.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.b_add.LookAndFeel.UseWindowsXPTheme = False
+        Me.b_add.Name = "b_add"
+        Me.b_add.Size = New System.Drawing.Size(64, 23)
+        Me.b_add.TabIndex = 5
+        Me.b_add.Text = "新增"
+        '
+        'FormMlgList
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
+        Me.ClientSize = New System.Drawing.Size(408, 375)
+        Me.Controls.Add(Me.GroupControl2)
+        Me.Controls.Add(Me.Grid)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Name = "FormMlgList"
+        Me.Text = "里程管理"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.t_mlg.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.t_des.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.t_dep.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Grid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
