@@ -83,7 +83,8 @@ Public Class FormDepartList
 
     Private Sub b_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_delete.Click
         Try
-
+            Dim d As New DeleteInfo
+            If d.DeleteData(GV, "DepartInfo") Then FormDepartList_Load(Me, e)
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -10,9 +10,9 @@ Public Class FormMailList
     Private Sub FormMailList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A right of 0 disables the button, and this handler never enables one, so a disabled
         ' button stays off until the form is reopened.
-        If GetUserRight("AddMail") = 0 Then b_add.Enabled = False
-        If GetUserRight("EditMail") = 0 Then b_edit.Enabled = False
-        If GetUserRight("DelMail") = 0 Then b_delete.Enabled = False
+        If GetRight.GetUserRight("AddMail") = 0 Then b_add.Enabled = False
+        If GetRight.GetUserRight("EditMail") = 0 Then b_edit.Enabled = False
+        If GetRight.GetUserRight("DelMail") = 0 Then b_delete.Enabled = False
         Dim D As New MailSetDB
         Grid.DataSource = D.Info("id,email", "", "order by id")
         D = Nothing

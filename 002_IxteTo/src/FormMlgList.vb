@@ -135,7 +135,7 @@ Public Class FormMlgList
             If PC.DeleteYesNo = True Then
                 ' Soft delete: rows are only flagged isdel=1, with the user and time of the change
                 ' stamped on them.
-                Update.Update(GV, "update mlgInfo set isdel=1 , updtuser='" & Replace(UserInfo.UserName, "'", "''") & "',updtdate='" & Now() & "'  where id in", 0)
+                Update.Update(GV, "update mlgInfo set isdel=1 , updtuser='" & Replace(PublicInfo.UserInfo.UserName, "'", "''") & "',updtdate='" & Now() & "'  where id in", 0)
                 PC.DeleteSuccess()
             End If
             ' Runs whether or not the delete was confirmed.

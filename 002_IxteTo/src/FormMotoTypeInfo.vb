@@ -74,7 +74,7 @@ Public Class FormMotoTypeInfo
 
             ' id "0" inserts and a positive id updates.
             If CDbl(id) = 0 Then
-                da.Insert(motoName, loadVol, loadWt, mem, user)
+                da.Insert(motoName, loadWt, loadVol, mem, user)
                 br.SaveSuccess(Panel1)
             End If
             If CDbl(id) > 0 Then

@@ -69,7 +69,7 @@ Public Class FormAddOrderFee
         tb = Me.customer_be
 
         Dim d As New IxteTo.FormClientList
-        d.parentForm = Me
+        d.a = Me
         d.ShowDialog()
 
     End Sub

@@ -24,7 +24,7 @@ Public Class FormDBBack
                     MsgBox("已有此文件!不可覆盖!", , "提示")
                     Exit Sub
                 End If
-                Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini ")
+                Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini")
                 Dim strdb As String = objReader.ReadToEnd
                 ' An empty DB.ini means the database sits beside the program.
                 If strdb = "" Then

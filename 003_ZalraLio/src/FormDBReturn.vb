@@ -30,7 +30,7 @@ Public Class FormDBReturn
                     Exit Sub
                 End If
             End If
-            Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini ")
+            Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini")
             Dim strdb As String = objReader.ReadToEnd
             If strdb = "" Then
                 strdb = System.Windows.Forms.Application.StartupPath()

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports JetOleDb
 
 
 Public Class FormDataBaseUpdate

@@ -36,7 +36,7 @@ Public Class FormSigned
     Try
       tb = t_signname
       Dim frm As New IxteTo.FormUserList
-      frm.prt = Me
+      frm.a = Me
       frm.ShowDialog()
     Catch ex As Exception
       MsgBox(Err.Description)

@@ -155,7 +155,8 @@ Partial Public Class FormUpload
 
     Private Sub b_upload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_upload.Click
         Try
-            Dim frm As New FormUploadMessage
+            Dim frm As New FormDoingUpload
+            frm.GVUp = Me.GV
             frm.ShowDialog()
             frm = Nothing
         Catch ex As Exception

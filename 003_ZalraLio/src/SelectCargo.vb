@@ -26,31 +26,31 @@ Public Class SelectCargo
     End Sub
 
     Private Sub BE_consignee_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BE_consignee.ButtonClick
-        ' tb is set to this editor before the modal list opens with this form as PForm.
+        ' tb is set to this editor before the modal list opens with this form as a.
         tb = Me.BE_consignee
         Dim frm As New IxteTo.FormClientList
-        frm.PForm = Me
+        frm.a = Me
         frm.ShowDialog()
     End Sub
 
     Private Sub BE_consignor_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BE_consignor.ButtonClick
         tb = Me.BE_consignor
         Dim frm As New IxteTo.FormClientList
-        frm.PForm = Me
+        frm.a = Me
         frm.ShowDialog()
     End Sub
 
     Private Sub BE_Dep_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BE_Dep.ButtonClick
         tb = Me.BE_Dep
         Dim frm As New IxteTo.FormAreaList
-        frm.PForm = Me
+        frm.a = Me
         frm.ShowDialog()
     End Sub
 
     Private Sub BE_Des_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BE_Des.ButtonClick
         tb = Me.BE_Des
         Dim frm As New IxteTo.FormAreaList
-        frm.PForm = Me
+        frm.a = Me
         frm.ShowDialog()
     End Sub
 

@@ -357,7 +357,7 @@ Public Class FileSrc
 
     Public Function getDocumentsSrc(ByVal OrderNo As String) As String
 
-        Dim objWriter1 As New System.IO.StreamReader(Application.StartupPath + "\FileSrc.ini ")
+        Dim objWriter1 As New System.IO.StreamReader(Application.StartupPath + "\FileSrc.ini")
         Dim Document As String = objWriter1.ReadToEnd()
         If Document = "" Then
             Document = Application.StartupPath + "\Documents\" + OrderNo

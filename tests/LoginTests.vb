@@ -1,0 +1,48 @@
+Imports ZalraLio
+
+<Collection("ui")>
+Public Class LoginTests
+    Public Sub New()
+        TestDb.Fresh()
+        Dialogs.Start()
+    End Sub
+
+    Private Function Login(ByVal user As String, ByVal pwd As String) As Boolean
+        Sub_Main.LoginResult = False
+        Dim f As New FormLogin
+        f.Show()
+        f.t_username.Text = user
+        f.t_pwd.Text = pwd
+        f.ButtonOk.PerformClick()
+        f.Dispose()
+        Return Sub_Main.LoginResult
+    End Function
+
+    <Fact>
+    Public Sub FirstLoginCreatesTheTrialRowAndPasses()
+        Assert.True(Login("admin", "admin"))
+        Dim cfg As DataTable = TestDb.Query("select * from dbconfig")
+        Assert.Equal(1, cfg.Rows.Count)
+        Assert.Equal("1", CStr(cfg.Rows(0)(2)))
+        Assert.Equal("admin", IxteTo.PublicInfo.UserInfo.UserCode)
+        Assert.Equal("61", IxteTo.PublicInfo.ConfigInfo.UseDate)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrWrongPasswordIsRefused()
+        Assert.False(Login("admin", ""))
+        Assert.False(Login("admin", "nope"))
+        Assert.Equal(New String() {"请输入密码！", "密码错误！"}, Dialogs.Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub TrialRefusesOldOrOverusedDatabase()
+        Login("admin", "admin")
+        Dim db As New DBOP.DBOP
+        db.Update("update dbconfig set usedate='" & Now.AddDays(-61) & "'")
+        Assert.False(Login("admin", "admin"))
+        db.Update("update dbconfig set usedate='" & Now & "', usedot=1000")
+        Assert.False(Login("admin", "admin"))
+        Assert.Equal(2, Dialogs.Messages.FindAll(Function(m) m.StartsWith("超过使用期限")).Count)
+    End Sub
+End Class

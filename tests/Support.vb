@@ -1,0 +1,56 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' 测试用: 每个测试一个新数据库 (由 LogisticsDb.sql 建在临时目录, DB.ini 指向它), 并代答消息框
+Public Class TestDb
+    Public Shared Folder As String
+
+    Public Shared Sub Fresh()
+        Folder = IO.Path.Combine(IO.Path.GetTempPath(), "logistics-test-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        Dim sql As String = IO.Path.Combine(Application.StartupPath, "LogisticsDb.sql")
+        For Each name As String In New String() {"LogisticsDb.mdb", "LogisticsUp.mdb"}
+            Dim p As New Process()
+            p.StartInfo = New ProcessStartInfo("sqlite3", """" & IO.Path.Combine(Folder, name) & """")
+            p.StartInfo.UseShellExecute = False
+            p.StartInfo.RedirectStandardInput = True
+            p.Start()
+            p.StandardInput.Write(IO.File.ReadAllText(sql))
+            p.StandardInput.Close()
+            p.WaitForExit()
+        Next
+        IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "DB.ini"), Folder)
+        IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "UpDB.ini"), Folder)
+    End Sub
+
+    Public Shared Function Query(ByVal sql As String) As DataTable
+        Return New DBOP.DBOP().search(sql).Tables(0)
+    End Function
+End Class
+
+Public Class Dialogs
+    ' 出现过的消息框文字, 以及对 是/否 框依次给出的回答
+    Public Shared Messages As New List(Of String)
+    Public Shared Answers As New Queue(Of DialogResult)
+    Private Shared WithEvents Poll As Timer
+
+    Public Shared Sub Start()
+        Messages.Clear()
+        Answers.Clear()
+        If Poll Is Nothing Then
+            Poll = New Timer()
+            Poll.Interval = 50
+        End If
+        Poll.Start()
+    End Sub
+
+    Private Shared Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Poll.Tick
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+End Class
