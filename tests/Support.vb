@@ -24,6 +24,10 @@ Public Class TestDb
         IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "UpDB.ini"), Folder)
     End Sub
 
+    Public Shared Sub Exec(ByVal sql As String)
+        Assert.True(New DBOP.DBOP().Update(sql))
+    End Sub
+
     Public Shared Function Query(ByVal sql As String) As DataTable
         Return New DBOP.DBOP().search(sql).Tables(0)
     End Function
@@ -39,6 +43,8 @@ Public Class Dialogs
         Messages.Clear()
         Answers.Clear()
         If Poll Is Nothing Then
+            ' 事件里未捕获的异常也记下
+            AddHandler Application.ThreadException, Sub(s, e) Messages.Add(e.Exception.Message)
             Poll = New Timer()
             Poll.Interval = 50
         End If
