@@ -51,12 +51,12 @@ Partial Public Class frmAccountMain
                 where = where & " and (应收金额=" & money & " or 应付金额=" & money & ")"
             End If
 
-            ' Entries whose bill number is a single space count as unbilled.
+            ' Entries whose bill number is empty count as unbilled.
             If t_haveacc.Text = "已入帐" Then
-                where = where & " and 帐单编号 <> ' ' "
+                where = where & " and 帐单编号 <> '' "
             End If
             If t_haveacc.Text = "未入帐" Then
-                where = where & " and 帐单编号 =' ' "
+                where = where & " and 帐单编号 ='' "
             End If
 
             ' The trailing % makes these number filters prefix matches. Doubling single quotes

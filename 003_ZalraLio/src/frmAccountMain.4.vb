@@ -33,13 +33,13 @@ Partial Public Class frmAccountMain
                 Exit Sub
             End If
             For i = 0 To a.Length - 1
-                sum1 = sum1 + GV.GetRowCellValue(a(i), "应收金额")
-                sum2 = sum2 + GV.GetRowCellValue(a(i), "应付金额")
+                sum1 = sum1 + GV.GetRowCellValue(a(i), "应付金额")
+                sum2 = sum2 + GV.GetRowCellValue(a(i), "应收金额")
             Next
             Me.totalcredit_tb.Text = sum1
             Me.totaldebit_tb.Text = sum2
-            ' Balance is payable minus receivable. For example, receivable 100 and payable 30 give
-            ' -70.
+            ' Balance is receivable minus payable. For example, receivable 100 and payable 30 give
+            ' 70.
             Me.totalbalance_tb.Text = (sum2 - sum1)
         Catch ex As Exception
             ' Err.Description holds the text of the exception caught here.
