@@ -423,6 +423,9 @@ Public Class OrderOpsTests
         Assert.Equal(New Object() {"F01", "运费", "C001", "甲公司", 800.0, 0.0}, a.Rows(0).ItemArray)
         Assert.Equal(New Object() {"F02", "装卸费", "C001", "甲公司", 0.0, 120.0}, a.Rows(1).ItemArray)
         Assert.Equal(2, f.GV1.RowCount)
+        ' 页脚: 应收、应付各自的合计
+        Assert.Equal(800.0, CDbl(f.GV1.Columns(6).SummaryItem.SummaryValue))
+        Assert.Equal(120.0, CDbl(f.GV1.Columns(7).SummaryItem.SummaryValue))
         f.GV1.FocusedRowHandle = 1
         Modal.Handle(Of FormAddOrderFee)(Sub(g)
                                              Assert.Equal("F01/运费", g.feetype_le.Text)
@@ -496,6 +499,21 @@ Public Class OrderOpsTests
         n.Show()
         n.b_opendocuments.PerformClick()
         Assert.Equal(New String() {"请先保存订单！"}, Dialogs.Messages.ToArray())
+        ' FileSrc.ini 空: 程序旁 Documents\<订单号>; 有内容: 原样用于每张订单
+        ' (getDocumentsSrc 不关闭读取器, 改写前先让它被回收)
+        Dim ini As String = IO.Path.Combine(Application.StartupPath, "FileSrc.ini")
+        Dim fs As New IxteTo.FileSrc
+        Try
+            Assert.Equal(Application.StartupPath & "\Documents\T1", fs.getDocumentsSrc("T1"))
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            IO.File.WriteAllText(ini, TestDb.Folder)
+            Assert.Equal(TestDb.Folder, fs.getDocumentsSrc("T2"))
+        Finally
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            IO.File.WriteAllText(ini, "")
+        End Try
     End Sub
 End Class
 

@@ -250,12 +250,12 @@ Public Class OrderFeeGVStyle
 
 
         CType(gv.Columns(7), Columns.GridColumn).SummaryItem.DisplayFormat = "{0}"
-        CType(gv.Columns(7), Columns.GridColumn).SummaryItem.FieldName = "应收金额"
+        CType(gv.Columns(7), Columns.GridColumn).SummaryItem.FieldName = "应付金额"
         CType(gv.Columns(7), Columns.GridColumn).SummaryItem.SummaryType = SummaryItemType.Sum
 
-        CType(gv.Columns(8), Columns.GridColumn).SummaryItem.DisplayFormat = "{0}"
-        CType(gv.Columns(8), Columns.GridColumn).SummaryItem.FieldName = "应收金额"
-        CType(gv.Columns(8), Columns.GridColumn).SummaryItem.SummaryType = SummaryItemType.Sum
+        CType(gv.Columns(6), Columns.GridColumn).SummaryItem.DisplayFormat = "{0}"
+        CType(gv.Columns(6), Columns.GridColumn).SummaryItem.FieldName = "应收金额"
+        CType(gv.Columns(6), Columns.GridColumn).SummaryItem.SummaryType = SummaryItemType.Sum
 
         'Bind DevExpress Grid Event
         AddHandler gv.CustomDrawCell, AddressOf Me.OrderFeeGVDrawCell
