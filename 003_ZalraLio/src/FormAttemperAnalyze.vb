@@ -47,8 +47,8 @@ Partial Public Class FormAttemperAnalyze
             Dim s_plantime2 As String = t_plantime2.Text
             Dim t_starttime As String = t_starttime1.Text
             Dim s_starttime2 As String = t_starttime2.Text
-            Dim s_startime As String = LeftStr(t_finishtime1.Text)
-            Dim s_endtime As String = RightStr(t_finishtime2.Text)
+            Dim s_startime As String = t_finishtime1.Text
+            Dim s_endtime As String = t_finishtime2.Text
             Dim s_driver As String = ReplaceYH(t_drivername.Text)
             Dim s_state As String = t_state.Text
 

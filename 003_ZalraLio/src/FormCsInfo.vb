@@ -38,6 +38,7 @@ Public Class FormCsInfo
                 t_csdate.EditValue = CType(MRow("cstime"), Date).Date
                 t_cstime.EditValue = CType(MRow("cstime"), Date).TimeOfDay
                 t_cscontent.EditValue = MRow("cscontent")
+                l_orderno.Text = MRow("orderno")
 
                 MRow = Nothing
                 perf = Nothing
