@@ -50,8 +50,8 @@ Public Class AttemperList
             plantime2 = t_plantime2.Text
             starttime1 = t_starttime1.Text
             starttime2 = t_starttime2.Text
-            finishtime1 = StrOp.LeftStr(t_finishtime1.Text)
-            finishtime2 = StrOp.RightStr(t_finishtime2.Text)
+            finishtime1 = t_finishtime1.Text
+            finishtime2 = t_finishtime2.Text
             driver = StrOp.ReplaceYH(t_drivername.Text)
             state = t_state.Text
 

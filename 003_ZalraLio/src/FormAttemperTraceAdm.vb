@@ -27,8 +27,8 @@ Public Class FormAttemperTraceAdm
             plantime2 = t_plantime2.Text
             starttime1 = t_starttime1.Text
             starttime2 = t_starttime2.Text
-            finishtime1 = IxteTo.StrOp.LeftStr(t_finishtime1.Text)
-            finishtime2 = IxteTo.StrOp.RightStr(t_finishtime2.Text)
+            finishtime1 = t_finishtime1.Text
+            finishtime2 = t_finishtime2.Text
             drivername = IxteTo.StrOp.ReplaceYH(t_drivername.Text)
             State = t_state.Text
             Select Case State
