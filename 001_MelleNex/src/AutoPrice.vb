@@ -25,8 +25,8 @@ Public Class AutoPrice
         End If
         If DeleteYesNo() = True Then
             ' Selected quotes are flagged isdel=1 rather than removed; quotes in the operator
-            ' number are doubled.
-            up.Update(GV, "update AutoPriceInfo set isdel=1, updtuser='" & Replace(OPNo, "'", "''") & "',updtdate='" & Now() & "' where id in", "id")
+            ' number are doubled. The last argument is a column index: 12 is id in FormPriceList's grid.
+            up.Update(GV, "update AutoPriceInfo set isdel=1, updtuser='" & Replace(OPNo, "'", "''") & "',updtdate='" & Now() & "' where id in", 12)
             DeleteSuccess()
             DeleteInfo = True
         Else

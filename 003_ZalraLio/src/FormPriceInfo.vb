@@ -58,6 +58,7 @@ Public Class FormPriceInfo
                 t_min.EditValue = dr("minvalue")
                 t_max.EditValue = dr("maxvalue")
                 t_price.EditValue = dr("price")
+                t_mem.EditValue = dr("mem")
                 dr = Nothing
                 dt.Dispose()
             End If

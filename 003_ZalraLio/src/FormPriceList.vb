@@ -109,7 +109,7 @@ Partial Public Class FormPriceList
             If pricetype.Length > 0 Then
                 selstr = selstr & " and pricetype='" & pricetype & "'"
             End If
-            If mototype.Length > 0 Then
+            If mototype <> "" Then
                 selstr = selstr & " and mototype='" & mototype & "'"
             End If
             If transporttype.Length > 0 Then
