@@ -83,6 +83,8 @@ Namespace DevExpress.XtraEditors.Repository
             If Appearance.Options.UseFont AndAlso Appearance.Font IsNot Nothing Then Owner.Font = Appearance.Font
             If Appearance.Options.UseBackColor AndAlso Not Appearance.BackColor.IsEmpty Then Owner.BackColor = Appearance.BackColor
             If Appearance.Options.UseForeColor AndAlso Not Appearance.ForeColor.IsEmpty Then Owner.ForeColor = Appearance.ForeColor
+            ' An empty calculator editor holds the number its NullText shows (the code embeds its Text in SQL as a number).
+            If TypeOf Owner Is CalcEdit AndAlso Owner.Text = "" Then Owner.Text = CType(Me, RepositoryItemTextEdit).NullText
         End Sub
     End Class
 
