@@ -251,6 +251,7 @@ Public Class OrderTests
         Dim r As DataRow = TestDb.Query("select * from OrderInfo where id=2").Rows(0)
         Assert.Equal("C2b|6|0|admin", r("custNo") & "|" & r("pcs") & "|" & r("needupload") & "|" & r("updtuser"))
         Assert.Equal(Sql(10, "18:00:00"), CDate(r("sendTime")).ToString("yyyy-MM-dd HH:mm:ss"))
+        IO.Directory.Delete(IO.Path.Combine(Application.StartupPath, "Documents", "DD2"))
         f.Close()
     End Sub
 
