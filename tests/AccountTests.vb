@@ -254,6 +254,7 @@ Public Class AccountTests
         d.t_feeTypeNo.Text = "F01/运费"
         d.customer_be.Text = "KH1/华东公司"
         d.debitCredit_tb.Text = "1/应收"
+        d.feeAmount_tb.Text = ""
         d.b_save.PerformClick()
         d.feeAmount_tb.Text = "5"
         d.debitCredit_tb.Text = ""

@@ -39,7 +39,7 @@ Friend Module OrderUi
         Timers.Add(tm)
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                    If TypeOf f Is T AndAlso f.Visible Then
+                                    If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal Then
                                         tm.Stop()
                                         Timers.Remove(tm)
                                         Try
@@ -69,7 +69,7 @@ Friend Module OrderUi
         Return String.Join(",", s)
     End Function
 
-    Public Function Today(ByVal days As Integer) As String
+    Public Function DayText(ByVal days As Integer) As String
         Return Date.Today.AddDays(days).ToShortDateString()
     End Function
 
@@ -90,7 +90,7 @@ Public Class OrderTests
     End Sub
 
     Private Shared Sub FillOrder(ByVal f As Form)
-        Fill(f, "t_des=北京", "t_dep=上海", "t_takedate=" & Today(0), "t_taketime=08:00:00", "t_senddate=" & Today(1), "t_sendtime=08:00:00",
+        Fill(f, "t_des=北京", "t_dep=上海", "t_takedate=" & DayText(0), "t_taketime=08:00:00", "t_senddate=" & DayText(1), "t_sendtime=08:00:00",
              "t_cargoname=steel", "t_pcs=3", "t_wt=40", "t_calcwt=40", "t_pricetype=重量", "t_price=120", "t_consignee=KH2/乙公司")
     End Sub
 
@@ -160,9 +160,9 @@ Public Class OrderTests
         Dim f As New FormEasyOrder
         f.Show()
         FillOrder(f)
-        Fill(f, "t_consignor=KH1/甲公司", "t_senddate=" & Today(0))
+        Fill(f, "t_consignor=KH1/甲公司", "t_senddate=" & DayText(0))
         f.b_save.PerformClick()
-        Fill(f, "t_senddate=" & Today(1), "t_orderno=DD9")
+        Fill(f, "t_senddate=" & DayText(1), "t_orderno=DD9")
         f.b_save.PerformClick()
         Fill(f, "t_orderno=DD8", "t_consignee=")
         f.b_save.PerformClick()
@@ -201,13 +201,13 @@ Public Class OrderTests
         SeedOrders()
         Dim f As New FormOrderList
         f.Show()
-        Fill(f, "t_taketimea=" & Today(-3))
+        Fill(f, "t_taketimea=" & DayText(-3))
         f.b_search.PerformClick()
         Assert.Equal("DD3,DD1", Rows(f.GV, "订单编号"))
-        Fill(f, "t_taketimea=", "t_sendtimea=" & Today(-2), "t_sendtimeb=" & Today(10))
+        Fill(f, "t_taketimea=", "t_sendtimea=" & DayText(-2), "t_sendtimeb=" & DayText(10))
         f.b_search.PerformClick()
         Assert.Equal("DD3,DD2,DD1", Rows(f.GV, "订单编号"))
-        Fill(f, "t_sendtimea=", "t_sendtimeb=", "t_inptdatea=" & Today(0))
+        Fill(f, "t_sendtimea=", "t_sendtimeb=", "t_inptdatea=" & DayText(0))
         f.b_search.PerformClick()
         Assert.Equal("DD3,DD2", Rows(f.GV, "订单编号"))
         f.b_TodayOrder.PerformClick()

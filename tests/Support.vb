@@ -40,6 +40,10 @@ Public Class Dialogs
     Private Shared WithEvents Poll As Timer
 
     Public Shared Sub Start()
+        ' 上一个测试留下的窗体先关掉, 免得被当成这个测试的对话框
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            f.Dispose()
+        Next
         Messages.Clear()
         Answers.Clear()
         If Poll Is Nothing Then
