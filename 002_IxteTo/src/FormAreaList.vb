@@ -17,8 +17,7 @@ Public Class FormAreaList
             If GetRight.GetUserRight("DelCity") = 0 Then b_delete.Enabled = False
 
             ' A non-empty shared cache is rebound as is; only an empty cache triggers a database
-            ' query. Add, edit and delete call this method, so they refetch only when the cache is
-            ' empty.
+            ' query. Add, edit and delete refetch through search().
             If BasicTalbe.S_CityDt.Rows.Count = 0 Then
                 search()
             Else
@@ -98,7 +97,7 @@ Public Class FormAreaList
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
         Try
             Dim p As New FormAreaInfo
-            If p.ShowDialog() = DialogResult.Yes Then AreaInfo_Load(Me, e)
+            If p.ShowDialog() = DialogResult.Yes Then search()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -113,7 +112,7 @@ Public Class FormAreaList
             p.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
             ' An empty id means no row is focused, so the dialog is not opened.
             If p.l_id.Text = "" Then Exit Sub
-            If p.ShowDialog() = DialogResult.Yes Then AreaInfo_Load(Me, e)
+            If p.ShowDialog() = DialogResult.Yes Then search()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -144,7 +143,7 @@ Public Class FormAreaList
                 py.DeleteSuccess()
             End If
             ' This runs even when the user declines the deletion.
-            AreaInfo_Load(Me, e)
+            search()
         Catch ex As Exception
             MsgBox(Err.Description)
             Exit Sub

@@ -88,7 +88,7 @@ Public Class FormClientList
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
         Try
             Dim f As New FormClientInfo
-            If f.ShowDialog = DialogResult.Yes Then FormClientList_Load(Me, e)
+            If f.ShowDialog = DialogResult.Yes Then search()
         Catch ex As Exception : MsgBox(Err.Description)
         End Try
     End Sub
@@ -99,7 +99,7 @@ Public Class FormClientList
             f.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
             ' An empty id means no row is focused, so the dialog is not opened.
             If f.l_id.Text = "" Then Exit Sub
-            If f.ShowDialog = DialogResult.Yes Then FormClientList_Load(Me, e)
+            If f.ShowDialog = DialogResult.Yes Then search()
         Catch ex As Exception : MsgBox(Err.Description)
         End Try
     End Sub
@@ -124,7 +124,7 @@ Public Class FormClientList
                 PublicClass.DeleteSuccess()
             End If
             ' Reloads whether or not the deletion was confirmed.
-            FormClientList_Load(Me, e)
+            search()
         Catch ex As Exception : MsgBox(Err.Description)
         End Try
     End Sub

@@ -64,7 +64,7 @@ Public Class FormFeeTypeInfo
             ' New entries carry "0" from Load; id is compared as a number.
             If id = 0 Then
                 da.Insert(no, name)
-                br.SaveSuccess(Panel1)
+                If br.SaveSuccess(Panel1) Then T_Code.Text = ca.GetCode("fee")
             End If
             If id > 0 Then
                 da.Update(no, name, " id=" & id)

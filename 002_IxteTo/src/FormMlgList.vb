@@ -97,7 +97,7 @@ Public Class FormMlgList
         Try
             Dim FrM As New FormMlgInfo
             If FrM.ShowDialog = DialogResult.Yes Then
-                FormMlgList_Load(Me, e)
+                search()
             End If
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -111,7 +111,7 @@ Public Class FormMlgList
             ' An empty id means no row is focused, so there is nothing to edit.
             If FrM.l_id.Text = "" Then Exit Sub
             If FrM.ShowDialog = DialogResult.Yes Then
-                FormMlgList_Load(Me, e)
+                search()
             End If
 
         Catch ex As Exception
@@ -139,7 +139,7 @@ Public Class FormMlgList
                 PC.DeleteSuccess()
             End If
             ' Runs whether or not the delete was confirmed.
-            FormMlgList_Load(Me, e)
+            search()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -123,7 +123,7 @@ Public Class FormMotoList
         Try
             Dim f As New FormMotoInfo()
             If f.ShowDialog() = DialogResult.Yes Then
-                Me.FormMotoList_Load(Me, e)
+                search()
             End If
         Catch Ex As Exception
             MsgBox(Err.Description)
@@ -138,7 +138,7 @@ Public Class FormMotoList
                 Exit Sub
             End If
             If f.ShowDialog() = DialogResult.Yes Then
-                Me.FormMotoList_Load(Me, e)
+                search()
             End If
         Catch Ex As Exception
             MsgBox(Err.Description)
@@ -165,7 +165,7 @@ Public Class FormMotoList
                 PublicClass.DeleteSuccess()
             End If
             ' The reload runs even when the user declines the prompt.
-            Me.FormMotoList_Load(Me, e)
+            search()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
