@@ -23,8 +23,9 @@ Public Class FormClientList
 
     Private Sub Grid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.DoubleClick
         Try
-            ' Puts "code/company" into the opener's tb, for example "C001/Acme". If a is Nothing,
-            ' the error is caught and shown.
+            ' Puts "code/company" into the opener's tb, for example "C001/Acme". Without an opener
+            ' (a is Nothing) a double-click does nothing.
+            If a Is Nothing Then Exit Sub
             a.tb.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "code") & "/" & GV.GetRowCellValue(GV.FocusedRowHandle, "company")
             Close()
         Catch ex As Exception : MsgBox(Err.Description)
