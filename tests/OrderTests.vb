@@ -111,7 +111,7 @@ Public Class OrderTests
         f.Show()
         Assert.Equal("DD1", f.t_orderno.Text)
         FillOrder(f)
-        OnShown(Of IxteTo.FormClientList)(Sub(p) Pick(p, 0))
+        OrderUi.OnShown(Of IxteTo.FormClientList)(Sub(p) OrderUi.Pick(p, 0))
         Raise(f, "t_consignor_ButtonClick")
         Raise(f, "t_consignor_LostFocus")
         Assert.Equal("010-1", Ctl(f, "t_tela").Text)
@@ -135,10 +135,10 @@ Public Class OrderTests
         Dim list As New FormOrderList
         list.Show()
         Dim state As String = ""
-        OnShown(Of FormOrderInfo)(Sub(f)
+        OrderUi.OnShown(Of FormOrderInfo)(Sub(f)
                                       FillOrder(f)
                                       Fill(f, "t_consignor=KH1/甲公司")
-                                      OnShown(Of IxteTo.FormUserList)(Sub(p) Pick(p, 0))
+                                      OrderUi.OnShown(Of IxteTo.FormUserList)(Sub(p) OrderUi.Pick(p, 0))
                                       Raise(f, "t_drivername_ButtonClick")
                                       Raise(f, "t_drivername_LostFocus")
                                       Dialogs.Answers.Enqueue(DialogResult.Yes)
@@ -178,7 +178,7 @@ Public Class OrderTests
         Dim f As New FormOrderList
         f.Show()
         f.b_search.PerformClick()
-        Assert.Equal("DD3,DD2,DD1", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD3,DD2,DD1", OrderUi.Rows(f.GV, "订单编号"))
         Assert.Equal("3|4500|9|10|150", f.GV.Columns(1).SummaryItem.SummaryValue & "|" & f.GV.Columns(5).SummaryItem.SummaryValue & "|" & f.GV.Columns(6).SummaryItem.SummaryValue & "|" & f.GV.Columns(7).SummaryItem.SummaryValue & "|" & f.GV.Columns(8).SummaryItem.SummaryValue)
         Dim cases As String(,) = {{"t_orderno", "DD2", "DD2"}, {"t_custno", "C3", "DD3"}, {"t_des", "上海", "DD3"}, {"t_dep", "广州", "DD2"},
             {"t_consignor", "KH2/乙公司", "DD2"}, {"t_consignee", "乙", "DD3,DD1"}, {"t_cs", "X/直客B", "DD2"}, {"t_agent", "代理A", "DD3,DD1"},
@@ -189,7 +189,7 @@ Public Class OrderTests
             f.b_clear.PerformClick()
             Ctl(f, cases(i, 0)).Text = cases(i, 1)
             f.b_search.PerformClick()
-            Assert.Equal(cases(i, 0) & "=" & cases(i, 2), cases(i, 0) & "=" & Rows(f.GV, "订单编号"))
+            Assert.Equal(cases(i, 0) & "=" & cases(i, 2), cases(i, 0) & "=" & OrderUi.Rows(f.GV, "订单编号"))
         Next
         Assert.Empty(Dialogs.Messages)
         f.Close()
@@ -203,15 +203,15 @@ Public Class OrderTests
         f.Show()
         Fill(f, "t_taketimea=" & DayText(-3))
         f.b_search.PerformClick()
-        Assert.Equal("DD3,DD1", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD3,DD1", OrderUi.Rows(f.GV, "订单编号"))
         Fill(f, "t_taketimea=", "t_sendtimea=" & DayText(-2), "t_sendtimeb=" & DayText(10))
         f.b_search.PerformClick()
-        Assert.Equal("DD3,DD2,DD1", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD3,DD2,DD1", OrderUi.Rows(f.GV, "订单编号"))
         Fill(f, "t_sendtimea=", "t_sendtimeb=", "t_inptdatea=" & DayText(0))
         f.b_search.PerformClick()
-        Assert.Equal("DD3,DD2", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD3,DD2", OrderUi.Rows(f.GV, "订单编号"))
         f.b_TodayOrder.PerformClick()
-        Assert.Equal("DD1", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD1", OrderUi.Rows(f.GV, "订单编号"))
         Assert.Empty(Dialogs.Messages)
         f.Close()
     End Sub
@@ -228,7 +228,7 @@ Public Class OrderTests
         f.GV.FocusedRowHandle = 2
         f.GV.SelectRow(2)
         Dim seen As String = ""
-        OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text & "|" & o.t_orderno.Enabled & "|" & Rows(o.GV, "品名") & "|" & Rows(o.GV1, "费用类型") & "|" & Rows(o.GV2, "跟踪描述") & "|" & Rows(o.GV3, "服务内容") & "|" & Ctl(o, "t_consignor").Text)
+        OrderUi.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text & "|" & o.t_orderno.Enabled & "|" & OrderUi.Rows(o.GV, "品名") & "|" & OrderUi.Rows(o.GV1, "费用类型") & "|" & OrderUi.Rows(o.GV2, "跟踪描述") & "|" & OrderUi.Rows(o.GV3, "服务内容") & "|" & Ctl(o, "t_consignor").Text)
         Raise(f, "Grid_DoubleClick")
         Assert.Equal("DD1|False|b,a|运费|left|called|甲公司", seen)
         Assert.Empty(Dialogs.Messages)
@@ -263,7 +263,7 @@ Public Class OrderTests
         f.Show()
         f.b_search.PerformClick()
         Dim seen As String = ""
-        OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text)
+        OrderUi.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text)
         f.GV.FocusedRowHandle = 0
         Dim no As String = CStr(f.GV.GetRowCellValue(0, "订单编号"))
         f.b_vieworderinfo.PerformClick()
@@ -295,7 +295,7 @@ Public Class OrderTests
         Assert.Equal(2, TestDb.Query("select * from OrderInfo where isdel=1 and orderno in ('DD1','DD2')").Rows.Count)
         Assert.Equal(0, TestDb.Query("select * from OrderCargo where isdel=0").Rows.Count)
         Assert.Equal(0, TestDb.Query("select * from OrderTrace where isdel=0").Rows.Count)
-        Assert.Equal("DD3", Rows(f.GV, "订单编号"))
+        Assert.Equal("DD3", OrderUi.Rows(f.GV, "订单编号"))
         Assert.Equal(New String() {"是否确定删除！", "是否确定删除！", "删除成功！"}, Dialogs.Messages.ToArray())
         f.Close()
     End Sub

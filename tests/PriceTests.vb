@@ -17,7 +17,7 @@ Public Class PriceTests
         Dim list As New FormPriceList
         list.Show()
         Dim code As String = ""
-        OnShown(Of FormPriceInfo)(Sub(f)
+        OrderUi.OnShown(Of FormPriceInfo)(Sub(f)
                                       code = f.t_code.Text
                                       Fill(f, "t_pricename=京沪体积", "s_transportType=国内", "t_des=北京", "t_dep=上海", "s_pricetype=体积", "t_min=0", "t_max=50", "t_price=80", "t_mem=m1")
                                       Dialogs.Answers.Enqueue(DialogResult.No)
@@ -27,7 +27,7 @@ Public Class PriceTests
         Assert.Equal("BJ1", code)
         Dim r As DataRow = TestDb.Query("select * from AutoPriceInfo where code='BJ1'").Rows(0)
         Assert.Equal("京沪体积|国内|体积|0|50|80|m1|admin", String.Join("|", r("pricename"), r("transporttype"), r("pricetype"), r("minvalue"), r("maxvalue"), r("price"), r("mem"), r("inptuser")))
-        Assert.Equal("BJ1,BJ9,BJ8,BJ7", Rows(list.GV, "code"))
+        Assert.Equal("BJ1,BJ9,BJ8,BJ7", OrderUi.Rows(list.GV, "code"))
         list.Close()
     End Sub
 
@@ -70,10 +70,10 @@ Public Class PriceTests
         f.Show()
         Fill(f, "s_pricetype=重量")
         f.b_submit.PerformClick()
-        Assert.Equal("BJ8,BJ7", Rows(f.GV, "code"))
+        Assert.Equal("BJ8,BJ7", OrderUi.Rows(f.GV, "code"))
         Fill(f, "s_pricetype=", "t_dep=广")
         f.b_submit.PerformClick()
-        Assert.Equal("BJ9", Rows(f.GV, "code"))
+        Assert.Equal("BJ9", OrderUi.Rows(f.GV, "code"))
         Assert.Empty(Dialogs.Messages)
         f.Close()
     End Sub
@@ -92,7 +92,7 @@ Public Class PriceTests
         f.b_del.PerformClick()
         Assert.Equal(New String() {"是否确定删除！", "删除成功！"}, Dialogs.Messages.ToArray())
         Assert.Equal("1|admin,0|,1|admin", String.Join(",", TestDb.Query("select isdel||'|'||updtuser from AutoPriceInfo order by id").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
-        Assert.Equal("BJ8", Rows(f.GV, "code"))
+        Assert.Equal("BJ8", OrderUi.Rows(f.GV, "code"))
         f.Close()
     End Sub
 
@@ -134,7 +134,7 @@ Public Class PriceTests
         f.Close()
         Dim o As New FormOrderInfo
         o.Show()
-        OnShown(Of IxteTo.FormMlgList)(Sub(p) Pick(p, 1))
+        OrderUi.OnShown(Of IxteTo.FormMlgList)(Sub(p) OrderUi.Pick(p, 1))
         Raise(o, "b_mlg_ButtonClick")
         Assert.Equal("2100", Ctl(o, "t_mlg").Text)
         o.Close()
