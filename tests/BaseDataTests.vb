@@ -274,11 +274,23 @@ Public Module Ui
         BasicTalbe.S_MotoDt = New DataTable : BasicTalbe.S_MlgDt = New DataTable
     End Sub
 
+    ' 在登录窗输入员工号和密码并按 登录
+    Public Function Login(ByVal user As String, ByVal pwd As String) As Boolean
+        ZalraLio.Sub_Main.LoginResult = False
+        Dim f As New ZalraLio.FormLogin
+        f.Show()
+        f.t_username.Text = user
+        f.t_pwd.Text = pwd
+        f.ButtonOk.PerformClick()
+        f.Dispose()
+        Return ZalraLio.Sub_Main.LoginResult
+    End Function
+
     ' 模态窗体 T 出现后, 在它自己的模态循环里执行 act; act 未关闭的窗体随后关闭
     Public Sub OnShown(Of T As Form)(ByVal act As Action(Of T))
         Dim tm As New Timer With {.Interval = 30}
         AddHandler tm.Tick, Sub()
-                                Dim f As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible)
+                                Dim f As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
                                 If f Is Nothing Then Return
                                 tm.Stop() : tm.Dispose()
                                 Try

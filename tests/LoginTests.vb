@@ -7,17 +7,6 @@ Public Class LoginTests
         Dialogs.Start()
     End Sub
 
-    Private Function Login(ByVal user As String, ByVal pwd As String) As Boolean
-        Sub_Main.LoginResult = False
-        Dim f As New FormLogin
-        f.Show()
-        f.t_username.Text = user
-        f.t_pwd.Text = pwd
-        f.ButtonOk.PerformClick()
-        f.Dispose()
-        Return Sub_Main.LoginResult
-    End Function
-
     <Fact>
     Public Sub FirstLoginCreatesTheTrialRowAndPasses()
         Assert.True(Login("admin", "admin"))

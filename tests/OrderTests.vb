@@ -5,12 +5,6 @@ Imports ZalraLio
 Friend Module OrderUi
     Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Public Sub Login()
-        IxteTo.PublicInfo.UserInfo.UserDT = TestDb.Query("select * from userinfo where code='admin'")
-        IxteTo.PublicInfo.UserInfo.UserCode = "admin"
-        IxteTo.PublicInfo.UserInfo.UserName = "系统管理员"
-    End Sub
-
     Public Function Ctl(ByVal f As Object, ByVal name As String) As Control
         Dim p As PropertyInfo = f.GetType().GetProperty(name, Any)
         If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
@@ -28,30 +22,6 @@ Friend Module OrderUi
     ' 如同点击/双击/离开控件: 调用窗体自己的事件处理
     Public Sub Raise(ByVal f As Object, ByVal handler As String)
         f.GetType().GetMethod(handler, Any).Invoke(f, New Object() {Nothing, Nothing})
-    End Sub
-
-    Private Timers As New List(Of Timer)
-
-    ' 程序以 ShowDialog 打开 T 后, 对它执行 act, 然后关上仍开着的它
-    Public Sub OnShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer()
-        tm.Interval = 50
-        Timers.Add(tm)
-        AddHandler tm.Tick, Sub()
-                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                    If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal Then
-                                        tm.Stop()
-                                        Timers.Remove(tm)
-                                        Try
-                                            act(CType(f, T))
-                                        Finally
-                                            If f.Visible Then f.Close()
-                                        End Try
-                                        Exit For
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
     End Sub
 
     ' 选取器窗体: 选中第 row 行并双击
@@ -83,7 +53,7 @@ Public Class OrderTests
     Public Sub New()
         TestDb.Fresh()
         Dialogs.Start()
-        Login()
+        Ui.LoginAdmin()
         TestDb.Exec("insert into CityInfo (code,cityName) values ('BJ','北京'),('SH','上海')")
         TestDb.Exec("insert into ClientInfo (code,company,addr,man,tel) values ('KH1','甲公司','北京路1号','张三','010-1'),('KH2','乙公司','上海路2号','李四','021-2')")
         TestDb.Exec("update userinfo set tel='139' where code='admin'")
@@ -111,7 +81,7 @@ Public Class OrderTests
         f.Show()
         Assert.Equal("DD1", f.t_orderno.Text)
         FillOrder(f)
-        OrderUi.OnShown(Of IxteTo.FormClientList)(Sub(p) OrderUi.Pick(p, 0))
+        Ui.OnShown(Of IxteTo.FormClientList)(Sub(p) OrderUi.Pick(p, 0))
         Raise(f, "t_consignor_ButtonClick")
         Raise(f, "t_consignor_LostFocus")
         Assert.Equal("010-1", Ctl(f, "t_tela").Text)
@@ -135,10 +105,10 @@ Public Class OrderTests
         Dim list As New FormOrderList
         list.Show()
         Dim state As String = ""
-        OrderUi.OnShown(Of FormOrderInfo)(Sub(f)
+        Ui.OnShown(Of FormOrderInfo)(Sub(f)
                                       FillOrder(f)
                                       Fill(f, "t_consignor=KH1/甲公司")
-                                      OrderUi.OnShown(Of IxteTo.FormUserList)(Sub(p) OrderUi.Pick(p, 0))
+                                      Ui.OnShown(Of IxteTo.FormUserList)(Sub(p) OrderUi.Pick(p, 0))
                                       Raise(f, "t_drivername_ButtonClick")
                                       Raise(f, "t_drivername_LostFocus")
                                       Dialogs.Answers.Enqueue(DialogResult.Yes)
@@ -228,7 +198,7 @@ Public Class OrderTests
         f.GV.FocusedRowHandle = 2
         f.GV.SelectRow(2)
         Dim seen As String = ""
-        OrderUi.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text & "|" & o.t_orderno.Enabled & "|" & OrderUi.Rows(o.GV, "品名") & "|" & OrderUi.Rows(o.GV1, "费用类型") & "|" & OrderUi.Rows(o.GV2, "跟踪描述") & "|" & OrderUi.Rows(o.GV3, "服务内容") & "|" & Ctl(o, "t_consignor").Text)
+        Ui.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text & "|" & o.t_orderno.Enabled & "|" & OrderUi.Rows(o.GV, "品名") & "|" & OrderUi.Rows(o.GV1, "费用类型") & "|" & OrderUi.Rows(o.GV2, "跟踪描述") & "|" & OrderUi.Rows(o.GV3, "服务内容") & "|" & Ctl(o, "t_consignor").Text)
         Raise(f, "Grid_DoubleClick")
         Assert.Equal("DD1|False|b,a|运费|left|called|甲公司", seen)
         Assert.Empty(Dialogs.Messages)
@@ -263,7 +233,7 @@ Public Class OrderTests
         f.Show()
         f.b_search.PerformClick()
         Dim seen As String = ""
-        OrderUi.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text)
+        Ui.OnShown(Of FormOrderInfo)(Sub(o) seen = o.t_orderno.Text)
         f.GV.FocusedRowHandle = 0
         Dim no As String = CStr(f.GV.GetRowCellValue(0, "订单编号"))
         f.b_vieworderinfo.PerformClick()

@@ -5,7 +5,7 @@ Public Class PriceTests
     Public Sub New()
         TestDb.Fresh()
         Dialogs.Start()
-        Login()
+        Ui.LoginAdmin()
         TestDb.Exec("insert into MlgInfo (start,arrive,mlg,type) values ('北京','上海',1200,1),('北京','东京',2100,2)")
         TestDb.Exec("insert into AutoPriceInfo (code,pricename,transporttype,des,dep,pricetype,minvalue,maxvalue,price,mem) values " &
             "('BJ7','w1','国内','北京','上海','重量',0,100,3,'n1'),('BJ8','w2','国内','北京','上海','重量',100,500,2.5,''),('BJ9','t','国内','北京','广州','整车',0,0,900,'')")
@@ -17,7 +17,7 @@ Public Class PriceTests
         Dim list As New FormPriceList
         list.Show()
         Dim code As String = ""
-        OrderUi.OnShown(Of FormPriceInfo)(Sub(f)
+        Ui.OnShown(Of FormPriceInfo)(Sub(f)
                                       code = f.t_code.Text
                                       Fill(f, "t_pricename=京沪体积", "s_transportType=国内", "t_des=北京", "t_dep=上海", "s_pricetype=体积", "t_min=0", "t_max=50", "t_price=80", "t_mem=m1")
                                       Dialogs.Answers.Enqueue(DialogResult.No)
@@ -134,7 +134,7 @@ Public Class PriceTests
         f.Close()
         Dim o As New FormOrderInfo
         o.Show()
-        OrderUi.OnShown(Of IxteTo.FormMlgList)(Sub(p) OrderUi.Pick(p, 1))
+        Ui.OnShown(Of IxteTo.FormMlgList)(Sub(p) OrderUi.Pick(p, 1))
         Raise(o, "b_mlg_ButtonClick")
         Assert.Equal("2100", Ctl(o, "t_mlg").Text)
         o.Close()

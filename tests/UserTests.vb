@@ -16,17 +16,6 @@ Public Class UserTests
         Ui.CloseAll()
     End Sub
 
-    Private Function Login(ByVal user As String, ByVal pwd As String) As Boolean
-        Sub_Main.LoginResult = False
-        Dim f As New FormLogin
-        f.Show()
-        f.t_username.Text = user
-        f.t_pwd.Text = pwd
-        f.ButtonOk.PerformClick()
-        f.Dispose()
-        Return Sub_Main.LoginResult
-    End Function
-
     Private Sub AddUser(ByVal list As FormUserList, ByVal code As String, ByVal name As String)
         Ui.OnShown(Of FormUserInfo)(Sub(f)
                                         f.t_code.Text = code : f.t_CName.Text = name
