@@ -10,27 +10,6 @@ Public Class ClientTests
         IxteTo.PublicInfo.UserInfo.UserDT = TestDb.Query("select * from userinfo where code='admin'")
     End Sub
 
-    ' 下一个出现的 T 窗体 (以 ShowDialog 打开) 在它自己的模态循环里交给 act; act 没关掉它就在这里关
-    Friend Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                    If TypeOf f Is T AndAlso f.Visible Then
-                                        tm.Stop()
-                                        tm.Dispose()
-                                        Try
-                                            act(CType(f, T))
-                                        Catch ex As Exception
-                                            Dialogs.Messages.Add(ex.Message)
-                                        End Try
-                                        If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
-                                        Return
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
-    End Sub
-
     ' 让网格只选中并聚焦第 n 行 (用户点一行)
     Friend Shared Sub Pick(ByVal gv As DevExpress.XtraGrid.Views.Grid.GridView, ByVal n As Integer)
         gv.ClearSelection()
@@ -61,7 +40,7 @@ Public Class ClientTests
         adm.Show()
         Dialogs.Answers.Enqueue(DialogResult.Yes)   ' 保存成功，是否继续使用窗口？ -> 继续录第二个
         Dialogs.Answers.Enqueue(DialogResult.No)
-        OnDialog(Of IxteTo.FormClientInfo)(Sub(f)
+        Ui.OnShown(Of IxteTo.FormClientInfo)(Sub(f)
                                                f.t_company.Text = "Alpha Trading"
                                                f.s_type.Text = "直接客户"
                                                f.t_man.Text = "Li"
@@ -84,7 +63,7 @@ Public Class ClientTests
         Assert.Equal("1", CStr(adm.GV.Columns(1).SummaryItem.DisplayFormat))   ' 代码列脚注: 行数
         Pick(adm.GV, 0)
         Dim loaded As String = ""
-        OnDialog(Of IxteTo.FormClientInfo)(Sub(f)
+        Ui.OnShown(Of IxteTo.FormClientInfo)(Sub(f)
                                                loaded = f.t_company.Text
                                                f.t_man.Text = "Wang"
                                                f.b_save.PerformClick()
@@ -96,7 +75,7 @@ Public Class ClientTests
         Assert.Equal("Wang", adm.GV.GetRowCellValue(0, "man"))
 
         Dim viewSave As Boolean = True
-        OnDialog(Of IxteTo.FormClientInfo)(Sub(f)
+        Ui.OnShown(Of IxteTo.FormClientInfo)(Sub(f)
                                                viewSave = f.b_save.Enabled
                                                f.b_exit.PerformClick()
                                            End Sub)
@@ -148,7 +127,7 @@ Public Class ClientTests
         adm.Show()
         Pick(adm.GV, 1)
         Dim target As String = "", rows As Integer = -1, content As String = ""
-        OnDialog(Of FormCsAdm)(Sub(f)
+        Ui.OnShown(Of FormCsAdm)(Sub(f)
                                    target = f.t_client.Text
                                    rows = f.GV3.RowCount
                                    content = CStr(f.GV3.GetRowCellValue(0, "服务内容"))
@@ -167,7 +146,7 @@ Public Class ClientTests
     Public Sub CsAdmAddsEditsSearchesAndDeletesRecords()
         Dim adm As New FormCsAdm
         adm.Show()
-        OnDialog(Of FormCsInfo)(Sub(f)
+        Ui.OnShown(Of FormCsInfo)(Sub(f)
                                     f.t_csdate.Text = CDate("2026-12-01").ToShortDateString()
                                     f.t_cstime.Text = "10:30:00"
                                     f.t_cscontent.Text = "asked about delivery"
@@ -187,7 +166,7 @@ Public Class ClientTests
         Assert.Equal(1, adm.GV3.RowCount)
         Pick(adm.GV3, 0)
         Dim target As String = ""
-        OnDialog(Of FormCsInfo)(Sub(f)
+        Ui.OnShown(Of FormCsInfo)(Sub(f)
                                     target = f.t_client.Text
                                     f.t_cscontent.Text = "delivery done"
                                     f.b_save.PerformClick()
@@ -196,7 +175,7 @@ Public Class ClientTests
         Assert.Equal("KH1/Alpha Trading", target)
         Assert.Equal("delivery done", adm.GV3.GetRowCellValue(0, "服务内容"))
         Dim viewSave As Boolean = True
-        OnDialog(Of FormCsInfo)(Sub(f) viewSave = f.b_save.Enabled)
+        Ui.OnShown(Of FormCsInfo)(Sub(f) viewSave = f.b_save.Enabled)
         adm.SimpleButton1.PerformClick()
         Assert.False(viewSave)
 
@@ -218,7 +197,7 @@ Public Class ClientTests
         Dim adm As New FormCsAdm
         adm.Show()
         Pick(adm.GV3, 0)
-        OnDialog(Of FormCsInfo)(Sub(f)
+        Ui.OnShown(Of FormCsInfo)(Sub(f)
                                     f.t_cscontent.Text = "edited in CRM"
                                     f.b_save.PerformClick()
                                 End Sub)
@@ -242,7 +221,7 @@ Public Class ClientTests
         Assert.False(adm.b_add.Enabled)
         Assert.False(adm.b_delete.Enabled)
         Dim canSave As Boolean = True
-        OnDialog(Of IxteTo.FormClientInfo)(Sub(f) canSave = f.b_save.Enabled)
+        Ui.OnShown(Of IxteTo.FormClientInfo)(Sub(f) canSave = f.b_save.Enabled)
         adm.b_edit.PerformClick()
         Assert.False(canSave)
         adm.Dispose()
