@@ -34,4 +34,15 @@ Public Class LoginTests
         Assert.False(Login("admin", "admin"))
         Assert.Equal(2, Dialogs.Messages.FindAll(Function(m) m.StartsWith("超过使用期限")).Count)
     End Sub
+
+    <Fact>
+    Public Sub RegisterLinkHandsTheRegistrationPageToTheDesktop()
+        Opener.Install()
+        Dim f As New FormLogin
+        f.Show()
+        Opener.Follow(f.LbReg)
+        Assert.Equal({"http://www.freight-portal.example/reg/register1.aspx"}, Opener.Opened())
+        Assert.Empty(Dialogs.Messages)
+        f.Dispose()
+    End Sub
 End Class

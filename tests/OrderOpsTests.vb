@@ -499,6 +499,11 @@ Public Class OrderOpsTests
         n.Show()
         n.b_opendocuments.PerformClick()
         Assert.Equal(New String() {"请先保存订单！"}, Dialogs.Messages.ToArray())
+        ' 已存订单: 其文件夹交给桌面打开
+        Opener.Install()
+        OpenOrder(NewOrder("DOC16")).b_opendocuments.PerformClick()
+        Assert.Equal({Application.StartupPath & "/Documents/DOC16"}, Opener.Opened())
+        Assert.Equal(1, Dialogs.Messages.Count)
         ' FileSrc.ini 空: 程序旁 Documents\<订单号>; 有内容: 原样用于每张订单
         ' (getDocumentsSrc 不关闭读取器, 改写前先让它被回收)
         Dim ini As String = IO.Path.Combine(Application.StartupPath, "FileSrc.ini")

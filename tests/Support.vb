@@ -64,3 +64,33 @@ Public Class Dialogs
         Next
     End Sub
 End Class
+
+' 桌面打开程序的替身: PATH 最前放一个 xdg-open, 把交给它的地址或文件夹记下
+Public Class Opener
+    Private Shared ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "logistics-opener")
+    Private Shared ReadOnly Log As String = IO.Path.Combine(Folder, "opened")
+
+    Public Shared Sub Install()
+        IO.Directory.CreateDirectory(Folder)
+        Dim script As String = IO.Path.Combine(Folder, "xdg-open")
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "printf '%s\n' ""$1"" >> """ & Log & """" & vbLf)
+        Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        If Not path.StartsWith(Folder) Then Environment.SetEnvironmentVariable("PATH", Folder & ":" & path)
+        IO.File.Delete(Log)
+    End Sub
+
+    ' 如同点击链接
+    Public Shared Sub Follow(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ' 交给桌面的各项 (xdg-open 是另一个进程, 稍等它写下)
+    Public Shared Function Opened() As String()
+        For i As Integer = 1 To 50
+            If IO.File.Exists(Log) Then Return IO.File.ReadAllLines(Log)
+            Threading.Thread.Sleep(100)
+        Next
+        Return New String() {}
+    End Function
+End Class

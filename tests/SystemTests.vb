@@ -220,11 +220,14 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub ContactsShowTheirText()
+    Public Sub ContactsShowTheirTextAndOpenTheSite()
+        Opener.Install()
         Dim f As New FormConnect
         f.Show()
         Assert.Contains("联系人", f.Label1.Text)
         Assert.Contains("专线招商热线", f.Label3.Text)
+        Opener.Follow(f.LinkLabel1)
+        Assert.Equal({"http://www.logistics-hub.example"}, Opener.Opened())
         f.Dispose()
     End Sub
 End Class

@@ -39,7 +39,12 @@ Public Class FormConnect
         Try
             ' Keep this URL in step with LinkLabel1.Text. If no browser can be started, the
             ' exception is ignored and the click does nothing.
-            System.Diagnostics.Process.Start("http://www.logistics-hub.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.logistics-hub.example")
+            Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+                ' Mono 6.8 cannot shell-open an address (mono/mono#19836): xdg-open can
+                System.Diagnostics.Process.Start("xdg-open", "http://www.logistics-hub.example")
+            End Try
         Catch ex As Exception
         End Try
     End Sub

@@ -82,7 +82,12 @@ Public Class FormLogin
     End Sub
 
     Private Sub LbReg_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LbReg.LinkClicked
-        System.Diagnostics.Process.Start("http://www.freight-portal.example/reg/register1.aspx")
+        Try
+            System.Diagnostics.Process.Start("http://www.freight-portal.example/reg/register1.aspx")
+        Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+            ' Mono 6.8 cannot shell-open an address (mono/mono#19836): xdg-open can
+            System.Diagnostics.Process.Start("xdg-open", "http://www.freight-portal.example/reg/register1.aspx")
+        End Try
     End Sub
 
 End Class

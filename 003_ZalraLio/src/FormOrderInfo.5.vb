@@ -65,7 +65,12 @@ Partial Public Class FormOrderInfo
             Dim fileSrc As New FileSrc
             ' Process.Start hands the path to the shell, so a folder opens in the file browser. A
             ' path that cannot be opened throws and ends in the message box.
-            System.Diagnostics.Process.Start(fileSrc.getDocumentsSrc(t_orderno.Text))
+            Try
+                System.Diagnostics.Process.Start(fileSrc.getDocumentsSrc(t_orderno.Text))
+            Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+                ' Mono 6.8 cannot shell-open a folder or address (mono/mono#19836): xdg-open can
+                System.Diagnostics.Process.Start("xdg-open", """" & fileSrc.getDocumentsSrc(t_orderno.Text).Replace("\", "/") & """")
+            End Try
             fileSrc = Nothing
         Catch ex As Exception
             MsgBox(Err.Description)
