@@ -129,13 +129,14 @@ Public Class ExcelTests
     Public Sub ImportPreviewsAndWritesOrdersWithTheirCargo()
         Dim file As String = MakeWorkbook({
             New String() {"XL18;C-1;上海;北京;2026-03-02 08:30;2026-03-05 17:00;普通;电视机;木箱;10;2.5;300;整车;现付;甲公司;021-111;张三;上海路1号;乙公司;010-222;李四;北京路2号;第一单",
-                          ";C-2;杭州;南京;;;;茶叶;袋;;;;;;戊公司;0571-5;孙七;杭州路5号;己公司;025-6;周八;南京路6号;"},
-            New String() {"XL18;木箱;6;100;80;60;1.5;180;上层", "XL18;木箱;4;90;70;50;1;120;", ";袋;2;30;20;10;0.1;5;"}})
+                          ";C-2;杭州;南京;;;;茶叶;袋;;;;;;戊公司;0571-5;孙七;杭州路5号;己公司;025-6;周八;南京路6号;",
+                          "XL18C;C-3;广州;深圳;;;;玻璃器皿;箱"},
+            New String() {"XL18;木箱;6;100;80;60;1.5;180;上层", "XL18;木箱;4;90;70;50;1;120;", ";袋;2;30;20;10;0.1;5;", "XL18C;箱;3;40;30;20;0.2;9;"}})
         Dim f As New FormLoadExcel
         f.Show()
         f.t_file.Text = file
         f.b_Preview.PerformClick()
-        Assert.Equal("总数=2", String.Format(f.GV.Columns(0).SummaryItem.DisplayFormat, f.GV.Columns(0).SummaryItem.SummaryValue))
+        Assert.Equal("总数=3", String.Format(f.GV.Columns(0).SummaryItem.DisplayFormat, f.GV.Columns(0).SummaryItem.SummaryValue))
         Assert.Equal("杭州", f.GV.GetRowCellValue(1, "des"))
         Dialogs.Answers.Enqueue(DialogResult.Yes)
         f.b_loading.PerformClick()
@@ -145,9 +146,9 @@ Public Class ExcelTests
         Assert.Equal(#3/2/2026 8:30:00 AM#, CDate(o.Rows(0)("taketime")))
         ' an empty number takes the next order code; empty pieces become 1
         Assert.Equal({"DD1", "1"}, {CStr(o.Rows(1)("orderno")), CStr(o.Rows(1)("pcs"))})
-        ' a cargo line without a number goes with the cargo line before it
-        Dim c As DataTable = TestDb.Query("select orderno, package, pcs, length, mem from OrderCargo order by id")
-        Assert.Equal("XL18 木箱 6 100 上层|XL18 木箱 4 90 0|XL18 袋 2 30 0", String.Join("|", c.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+        ' a cargo line without a number goes with the cargo line before it; each line takes its own order's 品名
+        Dim c As DataTable = TestDb.Query("select orderno, package, pcs, length, mem, cargoname from OrderCargo order by id")
+        Assert.Equal("XL18 木箱 6 100 上层 电视机|XL18 木箱 4 90 0 电视机|XL18 袋 2 30 0 电视机|XL18C 箱 3 40 0 玻璃器皿", String.Join("|", c.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
         Assert.True(IO.Directory.Exists(New IxteTo.FileSrc().getDocumentsSrc("DD1")))
         f.Close()
     End Sub

@@ -45,6 +45,8 @@ Public Class SystemTests
                                    If TypeOf o Is FormDoingUpload AndAlso o.Visible Then
                                        t.Stop()
                                        CType(o, FormDoingUpload).b_ok.PerformClick()
+                                       ' 出错时确认窗仍开着, 如用户一样按 取消
+                                       If Not o.IsDisposed Then CType(o, FormDoingUpload).b_clear.PerformClick()
                                        Exit For
                                    End If
                                Next
@@ -150,6 +152,23 @@ Public Class SystemTests
         Assert.Equal({"上传成功！"}, Dialogs.Messages.ToArray())
         Assert.Equal(0, Up("select * from OrderInfo").Rows.Count)
         Assert.Equal("U1", Listed(f))
+        f.Dispose()
+    End Sub
+
+    ' 中心库不在时: 错误只提示一次, 不报上传成功, 订单仍待上传
+    <Fact>
+    Public Sub UploadWithTheCentralDatabaseMissingKeepsTheOrdersPending()
+        Order("U1", 0)
+        Order("U2", 0)
+        IO.File.Delete(IO.Path.Combine(TestDb.Folder, "LogisticsUp.mdb"))
+        Dim f As New FormUpload
+        f.Show()
+        f.GV.SelectAll()
+        Upload(f)
+        Assert.Equal(1, Dialogs.Messages.Count)
+        Assert.NotEqual("上传成功！", Dialogs.Messages(0))
+        Assert.Equal(0, CInt(TestDb.Query("select count(*) from OrderInfo where needupload<>0").Rows(0)(0)))
+        Assert.Equal("U2,U1", Listed(f))
         f.Dispose()
     End Sub
 

@@ -102,5 +102,8 @@ Public Class UserTests
         Assert.Equal(New String() {"原密码输入错误！", "密码确认错误！", "密码更新成功！"}, Dialogs.Messages.ToArray())
         Assert.False(Login("zhang", "123"))
         Assert.True(Login("zhang", "n1"))
+        Dim g As New FormEditPwd : g.Show()
+        g.b_exit.PerformClick()
+        Assert.True(g.IsDisposed)
     End Sub
 End Class

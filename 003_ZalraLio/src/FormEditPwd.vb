@@ -39,4 +39,9 @@ Public Class FormEditPwd
         End Try
     End Sub
 
+    Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_exit.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
 End Class

@@ -291,9 +291,13 @@ Public Class FormLoadExcel
                         dr1(7) = 1
                     End If
 
-                    ' Every cargo line gets column 7 of the first order row, whatever order it
-                    ' belongs to; the arguments take weight (7) before volume (6).
-                    cInfo.Insert(code, dt.Rows(0).Item(7), dr1(1), dr1(2), dr1(7), dr1(6), dr1(3), dr1(4), dr1(5), dr1(8), IxteTo.PublicInfo.UserInfo.UserName)
+                    ' A cargo line gets column 7 of its own order's row, or of the first order row
+                    ' when none matches; the arguments take weight (7) before volume (6).
+                    Dim own As DataRow = dt.Rows(0)
+                    For j = 0 To dt.Rows.Count - 1
+                        If code = dt.Rows(j).Item(0) Then own = dt.Rows(j) : Exit For
+                    Next
+                    cInfo.Insert(code, own.Item(7), dr1(1), dr1(2), dr1(7), dr1(6), dr1(3), dr1(4), dr1(5), dr1(8), IxteTo.PublicInfo.UserInfo.UserName)
                     dr1 = Nothing
                 Next
                 MsgBox("文件导入成功！")

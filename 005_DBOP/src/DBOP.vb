@@ -55,7 +55,7 @@ Public Class DBOP
         Return ds
     End Function
 
-    '执行增删改, 成功返回 True; 出错提示并返回 False
+    '执行增删改, 成功返回 True; 出错时异常交给调用处
     Public Function Update(ByVal sql As String) As Boolean
         Dim c As New JetOleDb.OleDbConnection(ConnStr())
         Try
@@ -64,9 +64,6 @@ Public Class DBOP
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             Return True
-        Catch ex As Exception
-            MsgBox(Err.Description)
-            Return False
         Finally
             c.Close()
         End Try
