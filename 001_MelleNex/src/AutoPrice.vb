@@ -46,6 +46,7 @@ Public Class AutoPrice
         ' 10 with max 5 is rejected.
         If pricetype = "体积" Or pricetype = "重量" Then
             If StrJudge.Zero(max, pricetype & "最大值") Then Exit Function
+            If StrJudge.Empty(min, pricetype & "最小值") Then Exit Function
             If CSng(max) < CSng(min) Then
                 MsgBox("最大值必须大于或等于最小值！")
                 Exit Function
