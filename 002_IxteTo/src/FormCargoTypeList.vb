@@ -21,7 +21,7 @@ Public Class FormCargoTypeList
 
             Grid.DataSource = dt
             GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType() = dt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType() = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -63,17 +63,18 @@ Public Class FormCargoTypeList
     End Sub
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
         Try
-            Dim ff As FormCargoTypeInfo = New FormCargoTypeInfo
+            Using ff As FormCargoTypeInfo = New FormCargoTypeInfo
             If ff.ShowDialog() = DialogResult.Yes Then
                 FormCargoType_Load(Me, e)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
     End Sub
     Private Sub b_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_edit.Click
         Try
-            Dim ff As FormCargoTypeInfo = New FormCargoTypeInfo
+            Using ff As FormCargoTypeInfo = New FormCargoTypeInfo
             ff.l_id.Text = CStr(GV.GetRowCellValue(GV.FocusedRowHandle, "id"))
             ' With no focused row the id reads empty, so the edit dialog is not opened.
             If ff.l_id.Text = "" Then
@@ -82,6 +83,7 @@ Public Class FormCargoTypeList
             If ff.ShowDialog() = DialogResult.Yes Then
                 FormCargoType_Load(Me, e)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
