@@ -25,8 +25,8 @@ Public Class FormDepartList
             Dim da As New DataTable
             da = man.Info("*", selstr, " order by id")
             Me.Grid.DataSource = da
-            Me.GV.Columns(1).SummaryItem.DisplayFormat = da.Rows.Count
-            Me.GV.Columns(1).SummaryItem.SummaryType = da.Rows.Count
+            Me.GV.Columns(1).SummaryItem.DisplayFormat = "{0}"
+            Me.GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             da.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -35,11 +35,12 @@ Public Class FormDepartList
 
     Private Sub Grid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.DoubleClick
         Try
-            Dim f As New FormDepartInfo
+            Using f As New FormDepartInfo
             f.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
             If f.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 FormDepartList_Load(Me, e)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -47,10 +48,11 @@ Public Class FormDepartList
 
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
         Try
-            Dim f As New FormDepartInfo
+            Using f As New FormDepartInfo
             If f.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 FormDepartList_Load(Me, e)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -58,7 +60,7 @@ Public Class FormDepartList
 
     Private Sub b_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_edit.Click
         Try
-            Dim f As New FormDepartInfo
+            Using f As New FormDepartInfo
             f.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
             ' With no focused row the id is empty, so editing stops here.
             If f.l_id.Text = "" Then
@@ -68,6 +70,7 @@ Public Class FormDepartList
             If f.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 FormDepartList_Load(Me, e)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
