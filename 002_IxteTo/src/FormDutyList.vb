@@ -40,7 +40,7 @@ Public Class FormDutyList
             DT = DutyDB.Info("*", selstr, " order by id")
             Grid.DataSource = DT
             '这一句是显示合计数
-            GV.Columns(1).SummaryItem.DisplayFormat = DT.Rows.Count
+            GV.Columns(1).SummaryItem.DisplayFormat = "{0}"
             ' Columns(1) is duty, the second column added to the view, so the footer shows the row
             ' count under the name column.
             GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
