@@ -24,7 +24,7 @@ Public Class FormFeeTypeList
             ds1 = Info.Info("*", selstr, " order by id")
             Grid.DataSource = ds1
             GV.Columns(1).SummaryItem.DisplayFormat = ds1.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = ds1.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             ds1.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
