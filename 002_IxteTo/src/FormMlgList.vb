@@ -36,7 +36,7 @@ Public Class FormMlgList
             End If
             Grid.DataSource = S_MlgDt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = S_MlgDt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = S_MlgDt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -82,6 +82,7 @@ Public Class FormMlgList
             ' Cleared last, so the next query or search() starts from no conditions.
             selstr = ""
         Catch ex As Exception
+            selstr = ""
             MsgBox(Err.Description)
         End Try
     End Sub
