@@ -27,7 +27,7 @@ Public Class FormMotoTypeList
             Grid.DataSource = tempDt
 
             GV.Columns(1).SummaryItem.DisplayFormat = tempDt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = tempDt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             tempDt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
