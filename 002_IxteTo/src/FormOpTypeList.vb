@@ -26,7 +26,7 @@ Public Class FormOpTypeList
             dt = da.Info("*", selstr, " order by id")
             Grid.DataSource = dt
             GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
 
         Catch ex As Exception
