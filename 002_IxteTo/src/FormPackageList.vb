@@ -34,7 +34,7 @@ Public Class FormPackageList
             Grid.DataSource = dt
 
             GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -106,10 +106,11 @@ Public Class FormPackageList
 #Region " 新增 "
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
         Try
-            Dim w As New FormPackageInfo
-            If w.ShowDialog = Windows.Forms.DialogResult.Yes Then
-                FormPackageList_Load(Me, e)
-            End If
+            Using w As New FormPackageInfo
+                If w.ShowDialog = Windows.Forms.DialogResult.Yes Then
+                    FormPackageList_Load(Me, e)
+                End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -119,16 +120,17 @@ Public Class FormPackageList
 #Region " 编辑 "
     Private Sub b_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_edit.Click
         Try
-            Dim w As New FormPackageInfo
-            ' An empty id means no focused row, so there is nothing to edit.
-            w.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
-            If w.l_id.Text = "" Then
-                Exit Sub
-            End If
-            If w.ShowDialog = Windows.Forms.DialogResult.Yes Then
+            Using w As New FormPackageInfo
+                ' An empty id means no focused row, so there is nothing to edit.
+                w.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
+                If w.l_id.Text = "" Then
+                    Exit Sub
+                End If
+                If w.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
-                FormPackageList_Load(Me, e)
-            End If
+                    FormPackageList_Load(Me, e)
+                End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
