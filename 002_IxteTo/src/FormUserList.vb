@@ -37,7 +37,7 @@ Public Class FormUserList
             dt = userdb.InfoView("*", selstr, " order by id")
             Grid.DataSource = dt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
