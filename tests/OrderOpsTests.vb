@@ -504,19 +504,14 @@ Public Class OrderOpsTests
         OpenOrder(NewOrder("DOC16")).b_opendocuments.PerformClick()
         Assert.Equal({Application.StartupPath & "/Documents/DOC16"}, Opener.Opened())
         Assert.Equal(1, Dialogs.Messages.Count)
-        ' FileSrc.ini 空: 程序旁 Documents\<订单号>; 有内容: 原样用于每张订单
-        ' (getDocumentsSrc 不关闭读取器, 改写前先让它被回收)
+        ' FileSrc.ini 空: 程序旁 Documents\<订单号>; 有内容: 该文件夹下的 <订单号>
         Dim ini As String = IO.Path.Combine(Application.StartupPath, "FileSrc.ini")
         Dim fs As New IxteTo.FileSrc
         Try
             Assert.Equal(Application.StartupPath & "\Documents\T1", fs.getDocumentsSrc("T1"))
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
-            IO.File.WriteAllText(ini, TestDb.Folder)
-            Assert.Equal(TestDb.Folder, fs.getDocumentsSrc("T2"))
+            IO.File.WriteAllText(ini, TestDb.Folder & vbCrLf)
+            Assert.Equal(IO.Path.Combine(TestDb.Folder, "T2"), fs.getDocumentsSrc("T2"))
         Finally
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
             IO.File.WriteAllText(ini, "")
         End Try
     End Sub

@@ -72,7 +72,7 @@ Namespace UpdateData
                 oPSql(sqlBac)
                 If n < i Then OpUpdate(GV, n + 1, col)
             Catch ex As Exception
-                MsgBox(Err.Description)
+                Throw
             End Try
         End Sub
 
@@ -83,7 +83,7 @@ Namespace UpdateData
                 db.Update(sql11 + sqlBac + ")")
                 db = Nothing
             Catch ex As Exception
-                MsgBox(Err.Description)
+                Throw
             End Try
         End Sub
     End Class
@@ -103,7 +103,7 @@ Namespace UpdateData
                 db.Update(sql22 + sqlBac + "))")
                 db = Nothing
             Catch ex As Exception
-                MsgBox(Err.Description)
+                Throw
             End Try
         End Sub
     End Class
@@ -124,7 +124,7 @@ Namespace UpdateData
                 db.Update(sql33 + sqlBac + "))")
                 db = Nothing
             Catch ex As Exception
-                MsgBox(Err.Description)
+                Throw
             End Try
         End Sub
     End Class
@@ -334,6 +334,7 @@ Public Class PublicClass
                     GV.FocusedRowHandle = i
                     GV.ClearSelection()
                     GV.SelectRow(GV.FocusedRowHandle)
+                    SelectOP = True
                     Exit For
                 End If
             Next
@@ -358,9 +359,12 @@ Public Class FileSrc
     Public Function getDocumentsSrc(ByVal OrderNo As String) As String
 
         Dim objWriter1 As New System.IO.StreamReader(Application.StartupPath + "\FileSrc.ini")
-        Dim Document As String = objWriter1.ReadToEnd()
+        Dim Document As String = objWriter1.ReadToEnd().Trim()
+        objWriter1.Close()
         If Document = "" Then
             Document = Application.StartupPath + "\Documents\" + OrderNo
+        Else
+            Document = System.IO.Path.Combine(Document, OrderNo)
         End If
         Return Document
     End Function
