@@ -28,7 +28,7 @@ Public Class Attemper
     Private Sub Select1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Select1.Click
         Try
             Dim SelCargo As New SelectCargo
-            If SelCargo.ShowDialog = SelCargo.DialogResult Then
+            If SelCargo.ShowDialog <> System.Windows.Forms.DialogResult.Cancel Then
                 CargoStr = SelCargo.selstr
             End If
             Grid1.DataSource = da.SearchCargo("*", CargoStr, "order by orderno")

@@ -104,6 +104,7 @@ Public Class SelectCargo
         If t_Address2.Text <> "" Then
             selstr = selstr & " and consigneeaddr  like  '%" & Replace(t_Address2.Text, "'", "''") & "%'"
         End If
+        Me.DialogResult = DialogResult.OK
         Me.Close()
 
     End Sub
