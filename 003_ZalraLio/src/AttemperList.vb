@@ -118,7 +118,7 @@ Public Class AttemperList
                     Case "已到达"
                         state = 2
                 End Select
-                para = para & " and State=" & state & ""
+                para = para & " and State=" & CInt(state) & ""
             End If
 
 
