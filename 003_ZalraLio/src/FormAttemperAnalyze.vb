@@ -139,8 +139,11 @@ Partial Public Class FormAttemperAnalyze
     End Sub
 
     Private Sub b_rcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_rcalc.Click
-
-        Me.t_allprice.Text = Me.t_cost.Text * Me.t_mlg.Text
+        Try
+            Me.t_allprice.Text = Me.t_cost.Text * Me.t_mlg.Text
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
     End Sub
 
     Private Sub b_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_save.Click
