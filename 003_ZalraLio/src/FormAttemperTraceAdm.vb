@@ -81,7 +81,7 @@ Public Class FormAttemperTraceAdm
                     Case "已到达"
                         State = 2
                 End Select
-                selstr = selstr & " and State=" & State & ""
+                selstr = selstr & " and State=" & CInt(State) & ""
             End If
             If selstr <> "" Then
                 selstr = " and 配载单号 in (select planno from Attemper where isdel=0 " + selstr & ")"
@@ -152,7 +152,7 @@ Public Class FormAttemperTraceAdm
             End If
             Dim f As New FormTrackInfo
             f.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
-            f.l_Planno.Text = t_planNo.Text
+            f.l_Planno.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "配载单号")
             f.b_save.Enabled = False
             f.ShowDialog()
         Catch ee As Exception
