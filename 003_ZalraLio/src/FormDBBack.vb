@@ -26,6 +26,7 @@ Public Class FormDBBack
                 End If
                 Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini")
                 Dim strdb As String = objReader.ReadToEnd
+                objReader.Close()
                 ' An empty DB.ini means the database sits beside the program.
                 If strdb = "" Then
                     strdb = System.Windows.Forms.Application.StartupPath()
