@@ -32,6 +32,7 @@ Public Class FormDBReturn
             End If
             Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath() + "\DB.ini")
             Dim strdb As String = objReader.ReadToEnd
+            objReader.Close()
             If strdb = "" Then
                 strdb = System.Windows.Forms.Application.StartupPath()
             End If
