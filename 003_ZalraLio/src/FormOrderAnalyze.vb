@@ -96,7 +96,7 @@ Public Class FormOrderAnalyze
                     Case "不签收"
                         STR25 = 3
                 End Select
-                selstr = selstr & " and 订单状态='" & STR25 & "'"
+                selstr = selstr & " and 订单状态='" & Replace(STR25, "'", "''") & "'"
             End If
 
             DGBind()
@@ -254,9 +254,10 @@ Public Class FormOrderAnalyze
 
     '导出列表
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_print.Click
+        Dim xls As Excel.Application = Nothing
         Try
             If GV.SelectedRowsCount = 0 Then Exit Sub
-            Dim xls As New Excel.Application
+            xls = New Excel.Application
             Dim Pv As String = System.Windows.Forms.Application.StartupPath & "\DZList.xls"
             Dim Sv As String = System.Windows.Forms.Application.StartupPath & "\DZList1.xls"
             xls.Application.DisplayAlerts = False
@@ -307,6 +308,7 @@ Public Class FormOrderAnalyze
             xls.Visible = True
         Catch ex As Exception
             MsgBox("生成错误：" & Err.Description)
+            If Not xls Is Nothing Then xls.Quit()
         End Try
 
 
