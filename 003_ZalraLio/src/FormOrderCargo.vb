@@ -78,9 +78,10 @@ Public Class FormOrderCargo
     Private Sub t_package_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles t_package.ButtonClick
         Try
             tb = Me.t_package
-            Dim frm As New IxteTo.FormPackageList
-            frm.a = Me
-            frm.ShowDialog()
+            Using frm As New IxteTo.FormPackageList
+                frm.a = Me
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
