@@ -55,6 +55,7 @@ Partial Public Class FormOrderInfo
             Dim f As New IxteTo.FormMlgList
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -67,6 +68,7 @@ Partial Public Class FormOrderInfo
             Dim f As New IxteTo.FormMotoList
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -80,6 +82,7 @@ Partial Public Class FormOrderInfo
             Dim f As New IxteTo.FormUserList
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -92,6 +95,7 @@ Partial Public Class FormOrderInfo
             Dim f As New IxteTo.FormUserList
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -104,6 +108,7 @@ Partial Public Class FormOrderInfo
             Dim f As New FormPriceList
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -190,6 +195,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 CargoDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -210,6 +216,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 CargoDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -244,6 +251,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 TraceDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -263,6 +271,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 TraceDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -388,6 +397,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 FeeDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -415,6 +425,7 @@ Partial Public Class FormOrderInfo
             If (f.ShowDialog() = DialogResult.Yes) Then
                 FeeDGBind()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -460,6 +471,7 @@ Partial Public Class FormOrderInfo
             Dim f As New FormSendMail
             f.l_orderno.Text = t_orderno.Text
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
             ' The error text is shown after a fixed prefix, so any exception here, including one
