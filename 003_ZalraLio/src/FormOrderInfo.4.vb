@@ -9,6 +9,7 @@ Partial Public Class FormOrderInfo
 
 #Region "成生EXCEL"
     Private Sub b_createexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_createexcel.Click
+        Dim oExcel As Excel.Application = Nothing
         Try
             ' An editable order number means the order is not saved yet. The number names the
             ' export file and filters the cargo query, so the export stops here until the order is
@@ -17,7 +18,7 @@ Partial Public Class FormOrderInfo
                 MsgBox("请先保存订单！")
                 Exit Sub
             End If
-            Dim oExcel As New Excel.Application
+            oExcel = New Excel.Application
             Dim oSheet As Excel.Worksheet
             Dim oBooks As Excel.Workbook
             Dim exlSheetCur As Excel.Worksheet
@@ -181,6 +182,7 @@ Partial Public Class FormOrderInfo
         Catch ex As Exception
             ' Inside this Catch, Err.Description holds the message of the caught exception.
             MsgBox("订单生成错误：" & Err.Description)
+            If Not oExcel Is Nothing Then oExcel.Quit()
         End Try
 
     End Sub
