@@ -153,11 +153,12 @@ Public Class FormOrderTraceAdm
 
     Private Sub b_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_edit.Click
         Try
-            Dim frm As New FormTraceInfo
+            Using frm As New FormTraceInfo
             frm.l_id.Text = GV.GetRowCellValue(GV.FocusedRowHandle, "id")
             If frm.l_id.Text = "" Then Exit Sub
             If IxteTo.GetRight.GetUserRight("EditOrderTrace") = 0 Then frm.b_save.Enabled = False
             If frm.ShowDialog() = DialogResult.Yes Then Me.b_search_Click(Me, e)
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -179,7 +180,7 @@ Public Class FormOrderTraceAdm
 
     Private Sub b_vieworderinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_vieworderinfo.Click
         Try
-            Dim frm As New FormOrderInfo
+            Using frm As New FormOrderInfo
             Dim orderno As String = GV.GetRowCellValue(GV.FocusedRowHandle, "订单编号")
             Dim oif As New TalvaRix.OrderInfoDB
             Dim dt As DataTable = oif.Info("id", " and orderno='" & Replace(orderno, "'", "''") & "'", "")
@@ -189,6 +190,7 @@ Public Class FormOrderTraceAdm
             oif = Nothing
             If frm.l_id.Text = "" Then Exit Sub
             frm.ShowDialog()
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
