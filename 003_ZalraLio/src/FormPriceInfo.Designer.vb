@@ -507,7 +507,7 @@
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.ClientSize = New System.Drawing.Size(616, 237)
-        Me.Controls.Add(Me.t_des)
+        Me.PanelControl1.Controls.Add(Me.t_des)
         Me.Controls.Add(Me.PanelControl2)
         Me.Controls.Add(Me.PanelControl1)
         Me.Name = "FormPriceInfo"
