@@ -31,7 +31,7 @@ Partial Public Class FormPriceList
             dt = autoprice.Info("*", selstr, "order by id desc")
             Grid.DataSource = dt
             GV.Columns(1).SummaryItem.DisplayFormat = CStr(dt.Rows.Count)
-            GV.Columns(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -100,9 +100,9 @@ Partial Public Class FormPriceList
 
     Private Sub b_submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_submit.Click
         Try
-            Dim pricetype As String = s_pricetype.Text
+            Dim pricetype As String = s_pricetype.Text.Replace("'", "’")
             Dim mototype As String = IxteTo.StrOp.ReplaceYH(t_mototype.Text)
-            Dim transporttype As String = s_transportType.Text
+            Dim transporttype As String = s_transportType.Text.Replace("'", "’")
             Dim des As String = IxteTo.StrOp.ReplaceYH(t_des.Text)
             Dim dep As String = IxteTo.StrOp.ReplaceYH(t_dep.Text)
             selstr = ""
