@@ -88,5 +88,6 @@ Public Class FormSendMail
         ' s_from is filled only in Load, so sender changes made here appear only after this dialog
         ' is reopened.
         ml.ShowDialog()
+        ml.Dispose()
     End Sub
 End Class
