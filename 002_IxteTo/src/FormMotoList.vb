@@ -56,6 +56,7 @@ Public Class FormMotoList
                 CType(a.tb, DevExpress.XtraEditors.TextEdit).Text = Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "motoNo")
                 vol = Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "loadVol")
                 wt = Me.GV.GetRowCellValue(Me.GV.FocusedRowHandle, "loadWt")
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
             End If
         Catch Ex As Exception

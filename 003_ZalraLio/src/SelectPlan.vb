@@ -75,7 +75,7 @@ Public Class SelectPlan
         Dim f As New IxteTo.FormMotoList
         f.a = Me
         Dim r As DialogResult = f.ShowDialog
-        If r = f.DialogResult Then
+        If r <> System.Windows.Forms.DialogResult.Cancel Then
             ' Load weight and volume come from the chosen vehicle.
             t_loadwt.Text = f.wt
             t_loadvol.Text = f.vol
