@@ -33,6 +33,7 @@ Public Class FormTraceInfo
             ' CLng turns the id into a number before it joins the filter text; non-numeric text
             ' raises here.
             dt = traceDB.Info("*", " and id=" & CLng(l_id), "")
+            If dt.Rows.Count > 0 Then
             With dt.Rows(0)
                 Me.l_orderno.Text = .Item("orderno")
                 Me.t_tracestate.EditValue = .Item("tracestate")
@@ -43,6 +44,7 @@ Public Class FormTraceInfo
                 Me.t_tracetime.EditValue = CType(.Item("tracedate"), Date).TimeOfDay
                 Me.t_mem.EditValue = .Item("mem")
             End With
+            End If
             dt.Dispose()
         End If
     End Sub
