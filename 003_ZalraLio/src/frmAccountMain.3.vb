@@ -24,7 +24,7 @@ Partial Public Class frmAccountMain
         ' A missing bill number is tested last, so OrangeRed wins over every status colour. The
         ' null case is checked first because comparing DBNull with "" would fail.
         If IsDBNull(GV.GetDataRow(e.RowHandle).Item("帐单编号")) Then
-            e.Appearance.ForeColor = Color.OrangeRed
+            If GV.IsRowSelected(e.RowHandle) = False Then e.Appearance.ForeColor = Color.OrangeRed
         Else
             If (GV.GetDataRow(e.RowHandle).Item("帐单编号") = "" And GV.IsRowSelected(e.RowHandle) = False) Then
                 e.Appearance.ForeColor = Color.OrangeRed
