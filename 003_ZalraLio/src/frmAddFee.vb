@@ -41,6 +41,7 @@ Public Class frmAddFee
             feetypebf = Nothing
             MsgBox("费用保存成功！")
         Catch obj As Exception
+            MsgBox(obj.Message)
         End Try
     End Sub
 
