@@ -80,8 +80,8 @@ Public Class CargoTypeDB
            Dim dbsearch As DBOP.DBOP
            Dim sqlinsertstr As String
            sqlinsertstr = "insert into AgentInfo (code ,company ,addr ,man ,tel ,fax ,email,mem,inptuser) " & _
-                           "values ('" & code & "','" & company & "','" & addr & "','" & man & "','" & tel & "','" & _
-                           fax & "','" & email & "','" & mem & "','" & inptuser & "')"
+                           "values ('" & Replace(code, "'", "''") & "','" & Replace(company, "'", "''") & "','" & Replace(addr, "'", "''") & "','" & Replace(man, "'", "''") & "','" & Replace(tel, "'", "''") & "','" & _
+                           Replace(fax, "'", "''") & "','" & Replace(email, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
            dbsearch = New DBOP.DBOP()
            dbsearch.Update(sqlinsertstr)
            dbsearch.close()
@@ -190,7 +190,7 @@ Public Class CargoTypeDB
            Dim dbsearch As DBOP.DBOP
            Dim sqlinsertstr As String
            sqlinsertstr = "insert into PlanTrackInfo (planno ,state ,info ,TrackTime ,mem,inptuser) " & _
-                           "values ('" & planno & "','" & state & "','" & info & "', '" & TrackTime & "','" & mem & "','" & inptuser & "')"
+                           "values ('" & Replace(planno, "'", "''") & "','" & Replace(state, "'", "''") & "','" & Replace(info, "'", "''") & "', '" & Replace(TrackTime, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
            dbsearch = New DBOP.DBOP()
            dbsearch.Update(sqlinsertstr)
            dbsearch.close()
@@ -260,8 +260,8 @@ Public Class CargoTypeDB
            Dim dbsearch As DBOP.DBOP
            Dim sqlstr As String
            sqlstr = "insert into Attemper (PlanNo ,MotorNO ,Driver ,Retinue ,loadWt ,loadVol ,des,dep,PlanTime ,inptMan) " & _
-               "values ('" & PlanNo & "','" & MotorNO & "','" & Driver & "','" & Retinue & "','" & loadWt & _
-               "','" & loadVol & "','" & Des & "','" & Dep & "','" & PlanTime & "','" & inptMan & "')"
+               "values ('" & Replace(PlanNo, "'", "''") & "','" & Replace(MotorNO, "'", "''") & "','" & Replace(Driver, "'", "''") & "','" & Replace(Retinue, "'", "''") & "','" & Replace(loadWt, "'", "''") & _
+               "','" & Replace(loadVol, "'", "''") & "','" & Replace(Des, "'", "''") & "','" & Replace(Dep, "'", "''") & "','" & Replace(PlanTime, "'", "''") & "','" & Replace(inptMan, "'", "''") & "')"
            dbsearch = New DBOP.DBOP()
            dbsearch.Update(sqlstr)
            dbsearch.close()
