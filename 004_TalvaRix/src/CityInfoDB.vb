@@ -16,7 +16,7 @@ Public Class CityInfoDB
     Public Sub Insert(ByVal cityname As String, ByVal mnemonic As String, ByVal type As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into CityInfo (cityname ,type ,inptuser ,mnemonic ) values ('" & cityname & "'," & type & ",'" & inptuser & "','" & mnemonic & "')"
+        sqlstr = "insert into CityInfo (cityname ,type ,inptuser ,mnemonic ) values ('" & Replace(cityname, "'", "''") & "'," & type & ",'" & Replace(inptuser, "'", "''") & "','" & Replace(mnemonic, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
