@@ -17,7 +17,7 @@ Public Class ClientInfoDB
     Public Sub Insert(ByVal code As String, ByVal company As String, ByVal type As String, ByVal addr As String, ByVal man As String, ByVal tel As String, ByVal fax As String, ByVal email As String, ByVal mem As String, ByVal mnemonic As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into ClientInfo (code ,company ,type,addr ,man ,tel ,fax ,email,mem,inptuser,mnemonic) values ('" & code & "','" & company & "','" & type & "','" & addr & "','" & man & "','" & tel & "','" & fax & "','" & email & "','" & mem & "','" & inptuser & "','" & mnemonic & "')"
+        sqlstr = "insert into ClientInfo (code ,company ,type,addr ,man ,tel ,fax ,email,mem,inptuser,mnemonic) values ('" & Quote(code) & "','" & Quote(company) & "','" & Quote(type) & "','" & Quote(addr) & "','" & Quote(man) & "','" & Quote(tel) & "','" & Quote(fax) & "','" & Quote(email) & "','" & Quote(mem) & "','" & Quote(inptuser) & "','" & Quote(mnemonic) & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -27,11 +27,16 @@ Public Class ClientInfoDB
     Public Sub Update(ByVal code As String, ByVal company As String, ByVal type As String, ByVal addr As String, ByVal man As String, ByVal tel As String, ByVal fax As String, ByVal email As String, ByVal mem As String, ByVal mnemonic As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update ClientInfo set code ='" & code & "',company ='" & company & "',type='" & type & "',addr ='" & addr & "',man ='" & man & "',tel ='" & tel & "',fax ='" & fax & "',email ='" & email & "',mem ='" & mem & "',mnemonic ='" & mnemonic & "',updtuser ='" & updtuser & "',updtdate ='" & Now() & "' where " & selectstr
+        sqlstr = "update ClientInfo set code ='" & Quote(code) & "',company ='" & Quote(company) & "',type='" & Quote(type) & "',addr ='" & Quote(addr) & "',man ='" & Quote(man) & "',tel ='" & Quote(tel) & "',fax ='" & Quote(fax) & "',email ='" & Quote(email) & "',mem ='" & Quote(mem) & "',mnemonic ='" & Quote(mnemonic) & "',updtuser ='" & Quote(updtuser) & "',updtdate ='" & Now() & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
         DB.Dispose()
     End Sub
+
+    Private Function Quote(ByVal s As String) As String
+        If s Is Nothing Then Return s
+        Return s.Replace("'", "''")
+    End Function
 
 End Class
