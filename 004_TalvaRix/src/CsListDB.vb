@@ -27,10 +27,10 @@ Public Class CsListDB
         Dim s As String
         Dim sqlstr As String
         If CDbl(id) = 0 Then
-            sqlstr = "insert into CsList (orderno ,clientno ,clientname ,cstime ,cscontent,inptuser) values ('" + orderno + "','" + clientno + "','" + clientname + "', '" + cstime + "','" + cscontent + "','" + opname + "')"
+            sqlstr = "insert into CsList (orderno ,clientno ,clientname ,cstime ,cscontent,inptuser) values ('" + Replace(orderno, "'", "''") + "','" + Replace(clientno, "'", "''") + "','" + Replace(clientname, "'", "''") + "', '" + Replace(cstime, "'", "''") + "','" + Replace(cscontent, "'", "''") + "','" + Replace(opname, "'", "''") + "')"
         End If
         If CDbl(id) > 0 Then
-            s = "update CsList set orderno='" & orderno & "',clientno='" & clientno & "',clientname='" & clientname & "',cscontent='" & cscontent + "', updtuser='" + opname + "',cstime='" & cstime & "',updtdate='" & Now & "' where id=" & id & ""
+            s = "update CsList set orderno='" & Replace(orderno, "'", "''") & "',clientno='" & Replace(clientno, "'", "''") & "',clientname='" & Replace(clientname, "'", "''") & "',cscontent='" & Replace(cscontent, "'", "''") + "', updtuser='" + Replace(opname, "'", "''") + "',cstime='" & Replace(cstime, "'", "''") & "',updtdate='" & Now & "' where id=" & id & ""
             sqlstr = s
         End If
         Dim dbop As New DBOP.DBOP
