@@ -19,7 +19,7 @@ Public Class DepartInfoDB
     Public Sub Insert(ByVal code As String, ByVal depart As String, ByVal man As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into DepartInfo (code ,depart ,man ,mem,inptuser ) values ('" & code & "','" & depart & "','" & man & "','" & mem & "','" & inptuser & "')"
+        sqlstr = "insert into DepartInfo (code ,depart ,man ,mem,inptuser ) values ('" & Replace(code, "'", "''") & "','" & Replace(depart, "'", "''") & "','" & Replace(man, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
