@@ -18,7 +18,7 @@ Public Class DutyInfoDB
     Public Sub Insert(ByVal duty As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into DutyInfo (duty ,inptuser ,mem) values ('" & duty & "','" & inptuser & "', '" & mem & "')"
+        sqlstr = "insert into DutyInfo (duty ,inptuser ,mem) values ('" & Replace(duty, "'", "''") & "','" & Replace(inptuser, "'", "''") & "', '" & Replace(mem, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
