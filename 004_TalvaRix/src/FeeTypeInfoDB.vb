@@ -14,7 +14,7 @@ Public Class FeeTypeInfoDB
 
     '插入函数.
     Public Sub Insert(ByVal feetypeno As String, ByVal feetypename As String)
-        Dim sqlstr As String = "insert into feeType (feetypeno ,feetypename ) values ('" + feetypeno + "','" + feetypename + "' )"
+        Dim sqlstr As String = "insert into feeType (feetypeno ,feetypename ) values ('" + Replace(feetypeno, "'", "''") + "','" + Replace(feetypename, "'", "''") + "' )"
         Dim dbop As New DBOP.DBOP
         dbop.Update(sqlstr)
         dbop.close()
