@@ -18,7 +18,7 @@ Public Class MlgInfoDB
     Public Sub Insert(ByVal start As String, ByVal arrive As String, ByVal mlg As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into MlgInfo (start ,arrive ,mlg ,inptuser) values ('" & start & "','" & arrive & "','" & mlg & "','" & inptuser & "')"
+        sqlstr = "insert into MlgInfo (start ,arrive ,mlg ,inptuser) values ('" & Replace(start, "'", "''") & "','" & Replace(arrive, "'", "''") & "','" & mlg & "','" & inptuser & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -28,7 +28,7 @@ Public Class MlgInfoDB
     Public Sub Update(ByVal start As String, ByVal arrive As String, ByVal mlg As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update MlgInfo set start ='" & start & "',arrive ='" & arrive & "',mlg ='" & mlg & "',updtdate ='" & Now() & "',updtuser ='" & updtuser & "' where " & selectstr
+        sqlstr = "update MlgInfo set start ='" & Replace(start, "'", "''") & "',arrive ='" & Replace(arrive, "'", "''") & "',mlg ='" & mlg & "',updtdate ='" & Now() & "',updtuser ='" & updtuser & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
