@@ -18,7 +18,7 @@ Public Class MotoInfoDB
     Public Sub Insert(ByVal motoname As String, ByVal motono As String, ByVal mototype As String, ByVal driver As String, ByVal loadvol As String, ByVal loadwt As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into MotoInfo (motoname ,motono ,mototype ,driver ,loadvol ,loadwt ,mem ,inptuser) values ('" & motoname & "','" & motono & "','" & mototype & "','" & driver & "','" & loadvol & "','" & loadwt & "','" & mem & "','" & inptuser & "')"
+        sqlstr = "insert into MotoInfo (motoname ,motono ,mototype ,driver ,loadvol ,loadwt ,mem ,inptuser) values ('" & Replace(motoname, "'", "''") & "','" & Replace(motono, "'", "''") & "','" & Replace(mototype, "'", "''") & "','" & Replace(driver, "'", "''") & "','" & Replace(loadvol, "'", "''") & "','" & Replace(loadwt, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -28,7 +28,7 @@ Public Class MotoInfoDB
     Public Sub Update(ByVal motoname As String, ByVal motono As String, ByVal mototype As String, ByVal driver As String, ByVal loadvol As String, ByVal loadwt As String, ByVal mem As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update MotoInfo set motoname ='" & motoname & "',motono ='" & motono & "',mototype ='" & mototype & "',driver ='" & driver & "',loadvol ='" & loadvol & "',loadwt ='" & loadwt & "',mem ='" & mem & "',updtdate ='" & Now() & "',updtuser='" & updtuser & "' where " & selectstr
+        sqlstr = "update MotoInfo set motoname ='" & Replace(motoname, "'", "''") & "',motono ='" & Replace(motono, "'", "''") & "',mototype ='" & Replace(mototype, "'", "''") & "',driver ='" & Replace(driver, "'", "''") & "',loadvol ='" & Replace(loadvol, "'", "''") & "',loadwt ='" & Replace(loadwt, "'", "''") & "',mem ='" & Replace(mem, "'", "''") & "',updtdate ='" & Now() & "',updtuser='" & Replace(updtuser, "'", "''") & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
