@@ -18,7 +18,7 @@ Public Class MotoTypeDB
     Public Sub Insert(ByVal motoname As String, ByVal loadwt As String, ByVal loadvol As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into MotoType (motoname ,loadwt ,loadvol ,inptuser ,mem) values ('" & motoname & "','" & loadwt & "','" & loadvol & "','" & inptuser & "','" & mem & "')"
+        sqlstr = "insert into MotoType (motoname ,loadwt ,loadvol ,inptuser ,mem) values ('" & Replace(motoname, "'", "''") & "','" & Replace(loadwt, "'", "''") & "','" & Replace(loadvol, "'", "''") & "','" & Replace(inptuser, "'", "''") & "','" & Replace(mem, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -28,7 +28,7 @@ Public Class MotoTypeDB
     Public Sub Update(ByVal motoname As String, ByVal loadwt As String, ByVal loadvol As String, ByVal mem As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update MotoType set motoname ='" & motoname & "',loadwt ='" & loadwt & "',loadvol ='" & loadvol & "',updtdate ='" & Now() & "',updtuser ='" & updtuser & "',mem='" & mem & "' where " & selectstr
+        sqlstr = "update MotoType set motoname ='" & Replace(motoname, "'", "''") & "',loadwt ='" & Replace(loadwt, "'", "''") & "',loadvol ='" & Replace(loadvol, "'", "''") & "',updtdate ='" & Now() & "',updtuser ='" & Replace(updtuser, "'", "''") & "',mem='" & Replace(mem, "'", "''") & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
