@@ -17,7 +17,7 @@ Public Class OpTypeDB
     Public Sub Insert(ByVal optype As String, ByVal mem As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into OpType (optype,mem) values ('" & optype & "','" & mem & "')"
+        sqlstr = "insert into OpType (optype,mem) values ('" & Replace(optype, "'", "''") & "','" & Replace(mem, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -28,7 +28,7 @@ Public Class OpTypeDB
     Public Sub Update(ByVal optype As String, ByVal mem As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update OpType set optype='" & optype & "',mem='" & mem & "' where " & selectstr
+        sqlstr = "update OpType set optype='" & Replace(optype, "'", "''") & "',mem='" & Replace(mem, "'", "''") & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
