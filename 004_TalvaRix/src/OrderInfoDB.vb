@@ -41,12 +41,12 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + orderNo + "','" + custNo + "','" + transportType + "','" + des + "','" + _
-                               dep + "','" + mlg + "','" + takeTime + "','" + sendTime + "','" + cargoType + "','" + cargoName + "','" + _
-                               package + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + priceType + "'," + Price + ",'" + opType + "','" + paytype + "','" + sales + "','" + _
-                               agentNo + "','" + agentName + "','" + consignorNo + "','" + consignorName + "','" + consignorTel + "','" + consignorAddr + "','" + consignorMan + "','" + _
-                               consigneeNo + "','" + consigneeName + "','" + consigneeTel + "','" + consigneeAddr + "','" + consigneeman + "','" + mem + "','" + inptuser + "','" + motoNo + "','" + driverName + "','" + partyName + "','" + driverTel + "','" & _
-                               csNo & "','" & csName & "','" & otherNo & "','" & otherName & "')"
+                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + Esc(orderNo) + "','" + Esc(custNo) + "','" + Esc(transportType) + "','" + Esc(des) + "','" + _
+                               Esc(dep) + "','" + Esc(mlg) + "','" + Esc(takeTime) + "','" + Esc(sendTime) + "','" + Esc(cargoType) + "','" + Esc(cargoName) + "','" + _
+                               Esc(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Esc(priceType) + "'," + Price + ",'" + Esc(opType) + "','" + Esc(paytype) + "','" + Esc(sales) + "','" + _
+                               Esc(agentNo) + "','" + Esc(agentName) + "','" + Esc(consignorNo) + "','" + Esc(consignorName) + "','" + Esc(consignorTel) + "','" + Esc(consignorAddr) + "','" + Esc(consignorMan) + "','" + _
+                               Esc(consigneeNo) + "','" + Esc(consigneeName) + "','" + Esc(consigneeTel) + "','" + Esc(consigneeAddr) + "','" + Esc(consigneeman) + "','" + Esc(mem) + "','" + Esc(inptuser) + "','" + Esc(motoNo) + "','" + Esc(driverName) + "','" + Esc(partyName) + "','" + Esc(driverTel) + "','" & _
+                               Esc(csNo) & "','" & Esc(csName) & "','" & Esc(otherNo) & "','" & Esc(otherName) & "')"
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -67,16 +67,16 @@ Public Class OrderInfoDB
                       ByVal driverTel As String, ByVal csNo As String, _
                       ByVal csName As String, ByVal otherNo As String, ByVal otherName As String, _
                       ByVal selectstr As String)
-        Dim sqlstr As String = "update OrderInfo set orderNo ='" + orderNo + "',custNo ='" + custNo + "',transportType ='" + transportType + "',des ='" + des + _
-                               "',dep ='" + dep + "',mlg ='" + mlg + "',takeTime ='" + takeTime + "',sendTime ='" + sendTime + "',cargoType ='" + cargoType + _
-                               "',cargoName ='" + cargoName + "',package ='" + package + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
-                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + priceType + "',Price ='" + Price + _
-                               "',opType ='" + opType + "',paytype ='" + paytype + "',sales ='" + sales + "',agentNo ='" + agentNo + "',agentName ='" + agentName + _
-                               "',consignorNo ='" + consignorNo + "',consignorName ='" + consignorName + "',consignorTel ='" + consignorTel + _
-                               "',consignorAddr ='" + consignorAddr + "',consignorMan ='" + consignorMan + "',consigneeNo ='" + consigneeNo + "',consigneeName ='" + consigneeName + _
-                               "',consigneeTel ='" + consigneeTel + "',consigneeAddr ='" + consigneeAddr + "',consigneeman ='" + consigneeman + "',mem ='" + mem + _
-                               "',updtuser ='" + updtuser + "',updtdate ='" + CStr(Now) + "',motoNo ='" + motoNo + "',driverName ='" + driverName + _
-                               "',partyName ='" + partyName + "',driverTel='" + driverTel + "',csNo='" & csNo & "',csname='" & csName & "',otherNo='" & otherNo & "',otherName='" & otherName & "',needupload=0 where " + selectstr
+        Dim sqlstr As String = "update OrderInfo set orderNo ='" + Esc(orderNo) + "',custNo ='" + Esc(custNo) + "',transportType ='" + Esc(transportType) + "',des ='" + Esc(des) + _
+                               "',dep ='" + Esc(dep) + "',mlg ='" + Esc(mlg) + "',takeTime ='" + Esc(takeTime) + "',sendTime ='" + Esc(sendTime) + "',cargoType ='" + Esc(cargoType) + _
+                               "',cargoName ='" + Esc(cargoName) + "',package ='" + Esc(package) + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
+                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + Esc(priceType) + "',Price ='" + Esc(Price) + _
+                               "',opType ='" + Esc(opType) + "',paytype ='" + Esc(paytype) + "',sales ='" + Esc(sales) + "',agentNo ='" + Esc(agentNo) + "',agentName ='" + Esc(agentName) + _
+                               "',consignorNo ='" + Esc(consignorNo) + "',consignorName ='" + Esc(consignorName) + "',consignorTel ='" + Esc(consignorTel) + _
+                               "',consignorAddr ='" + Esc(consignorAddr) + "',consignorMan ='" + Esc(consignorMan) + "',consigneeNo ='" + Esc(consigneeNo) + "',consigneeName ='" + Esc(consigneeName) + _
+                               "',consigneeTel ='" + Esc(consigneeTel) + "',consigneeAddr ='" + Esc(consigneeAddr) + "',consigneeman ='" + Esc(consigneeman) + "',mem ='" + Esc(mem) + _
+                               "',updtuser ='" + Esc(updtuser) + "',updtdate ='" + CStr(Now) + "',motoNo ='" + Esc(motoNo) + "',driverName ='" + Esc(driverName) + _
+                               "',partyName ='" + Esc(partyName) + "',driverTel='" + Esc(driverTel) + "',csNo='" & Esc(csNo) & "',csname='" & Esc(csName) & "',otherNo='" & Esc(otherNo) & "',otherName='" & Esc(otherName) & "',needupload=0 where " + selectstr
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -102,18 +102,23 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + orderNo + "','" + custNo + "','" + _
-                               transportType + "','" + des + "','" + _
-                               dep + "','" + mlg + "','" + takeTime + "','" + sendTime + "','" + cargoType + "','" + cargoName + "','" + _
-                               package + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + priceType + "'," + Price + ",'" + opType + "','" + _
-                               paytype + "','" + sales + "','" + agentNo + "','" + agentName + "','" + consignorNo + "','" + consignorName + "','" + consignorTel + "','" + consignorAddr + "','" + consignorMan + "','" + _
-                               consigneeNo + "','" + consigneeName + "','" + consigneeTel + "','" + consigneeAddr + "','" + consigneeman + "','" + mem + "','" + inptuser + "','" + motoNo + "','" + driverName + "','" + _
-                               partyName + "','" + driverTel + "','" + motoGoTime + "','" + SignTime + "','" + _
-                               SignName + "','" + SignMem + "','" + orderState + "','" & csNo & "','" & csName & "')"
+                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + Esc(orderNo) + "','" + Esc(custNo) + "','" + _
+                               Esc(transportType) + "','" + Esc(des) + "','" + _
+                               Esc(dep) + "','" + Esc(mlg) + "','" + Esc(takeTime) + "','" + Esc(sendTime) + "','" + Esc(cargoType) + "','" + Esc(cargoName) + "','" + _
+                               Esc(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Esc(priceType) + "'," + Price + ",'" + Esc(opType) + "','" + _
+                               Esc(paytype) + "','" + Esc(sales) + "','" + Esc(agentNo) + "','" + Esc(agentName) + "','" + Esc(consignorNo) + "','" + Esc(consignorName) + "','" + Esc(consignorTel) + "','" + Esc(consignorAddr) + "','" + Esc(consignorMan) + "','" + _
+                               Esc(consigneeNo) + "','" + Esc(consigneeName) + "','" + Esc(consigneeTel) + "','" + Esc(consigneeAddr) + "','" + Esc(consigneeman) + "','" + Esc(mem) + "','" + Esc(inptuser) + "','" + Esc(motoNo) + "','" + Esc(driverName) + "','" + _
+                               Esc(partyName) + "','" + Esc(driverTel) + "','" + Esc(motoGoTime) + "','" + Esc(SignTime) + "','" + _
+                               Esc(SignName) + "','" + Esc(SignMem) + "','" + Esc(orderState) + "','" & Esc(csNo) & "','" & Esc(csName) & "')"
         Dim dbop1 As New DBOP.DBOPUP.DBOPUP
 
         dbop1.Update(sqlstr)
         dbop1.close()
         dbop1.Dispose()
+    End Function
+
+    Private Function Esc(ByVal s As String) As String
+        If s Is Nothing Then Return s
+        Return s.Replace("'", "''")
     End Function
 End Class
