@@ -27,13 +27,16 @@ Public Class OrderTraceDB
     End Function
 
     Public Sub Insert(ByVal orderno As String, ByVal tracestate As String, ByVal tracedes As String, ByVal tracedate As String, ByVal mem As String, ByVal inptuser As String)
-        Dim sqlstr As String = "insert into OrderTrace (orderno ,tracestate ,tracedes ,tracedate ,mem,inptuser) values ('" + orderno + "','" + tracestate + "','" + tracedes + "', '" + tracedate + "','" + mem + "','" + inptuser + "')"
-        Dim sqlstr1 As String = "update orderinfo set needupload=0 where isdel=0 and orderno='" & orderno & "'"
+        Dim sqlstr As String = "insert into OrderTrace (orderno ,tracestate ,tracedes ,tracedate ,mem,inptuser) values ('" + Replace(orderno, "'", "''") + "','" + Replace(tracestate, "'", "''") + "','" + Replace(tracedes, "'", "''") + "', '" + Replace(tracedate, "'", "''") + "','" + Replace(mem, "'", "''") + "','" + Replace(inptuser, "'", "''") + "')"
+        Dim sqlstr1 As String = "update orderinfo set needupload=0 where isdel=0 and orderno='" & Replace(orderno, "'", "''") & "'"
         Dim dbop As New DBOP.DBOP
-        dbop.Update(sqlstr)
-        dbop.Update(sqlstr1)
-        dbop.close()
-        dbop.Dispose()
+        Try
+            dbop.Update(sqlstr)
+            dbop.Update(sqlstr1)
+        Finally
+            dbop.close()
+            dbop.Dispose()
+        End Try
 
     End Sub
 
