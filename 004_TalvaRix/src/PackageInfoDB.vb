@@ -17,7 +17,7 @@ Public Class PackageInfoDB
     Public Sub Insert(ByVal package As String, ByVal length As String, ByVal width As String, ByVal height As String, ByVal vol As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into PackageInfo (package ,length ,width ,height,vol,inptuser,mem ) values ('" & package & "','" & length & "','" & width & "','" & height & "','" & vol & "','" & inptuser & "','" & mem & "')"
+        sqlstr = "insert into PackageInfo (package ,length ,width ,height,vol,inptuser,mem ) values ('" & Replace(package, "'", "''") & "','" & Replace(length, "'", "''") & "','" & Replace(width, "'", "''") & "','" & Replace(height, "'", "''") & "','" & Replace(vol, "'", "''") & "','" & Replace(inptuser, "'", "''") & "','" & Replace(mem, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
