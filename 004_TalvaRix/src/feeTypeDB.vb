@@ -32,10 +32,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & orderNo & "',feeTypeNo='" & feetypeNo & "', feetypename= '" & feetypeName & "',  customerno ='" & customerNo & "' ,customername= '" & customerName & "', debit= " & debit & ", credit= " & credit & ", memo1 ='" & memo & "' ,inputperson ='" & inputperson & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & sqlText(orderNo) & "',feeTypeNo='" & sqlText(feetypeNo) & "', feetypename= '" & sqlText(feetypeName) & "',  customerno ='" & sqlText(customerNo) & "' ,customername= '" & sqlText(customerName) & "', debit= " & sqlNumber(debit) & ", credit= " & sqlNumber(credit) & ", memo1 ='" & sqlText(memo) & "' ,inputperson ='" & sqlText(inputperson) & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & orderNo & "','" & feetypeNo & "','" & feetypeName & "','" & customerNo & "','" & customerName & "'," & debit & "," & credit & ",'" & memo & "','" & inputperson & "')"
+                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & sqlText(orderNo) & "','" & sqlText(feetypeNo) & "','" & sqlText(feetypeName) & "','" & sqlText(customerNo) & "','" & sqlText(customerName) & "'," & sqlNumber(debit) & "," & sqlNumber(credit) & ",'" & sqlText(memo) & "','" & sqlText(inputperson) & "')"
 
             End If
 
@@ -53,10 +53,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & orderNo & "', feetypeno='" & feetypeNo & "', feetypename= '" & feetypeName & "',  customerno ='" & customerNo & "' ,customername= '" & customerName & "', debit= " & debit & ", credit= " & credit & ", memo1 ='" & memo & "' ,inputperson ='" & inputperson & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & sqlText(orderNo) & "', feetypeno='" & sqlText(feetypeNo) & "', feetypename= '" & sqlText(feetypeName) & "',  customerno ='" & sqlText(customerNo) & "' ,customername= '" & sqlText(customerName) & "', debit= " & sqlNumber(debit) & ", credit= " & sqlNumber(credit) & ", memo1 ='" & sqlText(memo) & "' ,inputperson ='" & sqlText(inputperson) & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & orderNo & "','" & feetypeNo & "','" & feetypeName & "','" & customerNo & "','" & customerName & "'," & debit & "," & credit & ",'" & memo & "','" & inputperson & "')"
+                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & sqlText(orderNo) & "','" & sqlText(feetypeNo) & "','" & sqlText(feetypeName) & "','" & sqlText(customerNo) & "','" & sqlText(customerName) & "'," & sqlNumber(debit) & "," & sqlNumber(credit) & ",'" & sqlText(memo) & "','" & sqlText(inputperson) & "')"
 
             End If
 
@@ -66,6 +66,15 @@ Public Class feeTypeDB
 
             MsgBox(Err.Description)
         End Try
+    End Function
+
+    Private Shared Function sqlText(ByVal s As String) As String
+        If s Is Nothing Then Return ""
+        Return s.Replace("'", "''")
+    End Function
+
+    Private Shared Function sqlNumber(ByVal s As String) As String
+        Return CDec(s).ToString(Globalization.CultureInfo.InvariantCulture)
     End Function
 
 
