@@ -23,7 +23,7 @@ Public Class FormAreaList
             Else
                 Grid.DataSource = BasicTalbe.S_CityDt
                 GV.Columns(1).SummaryItem.DisplayFormat = BasicTalbe.S_CityDt.Rows.Count
-                GV.Columns(1).SummaryItem.SummaryType = BasicTalbe.S_CityDt.Rows.Count
+                GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
 
             End If
 
@@ -80,7 +80,7 @@ Public Class FormAreaList
             dt = da.Info("*", selstr, " order by mnemonic")
             Grid.DataSource = dt
             GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Grid.Focus()
         Catch ex As Exception
@@ -190,7 +190,7 @@ Public Class FormAreaList
             BasicTalbe.S_CityDt = da.Info("*", selstr, " order by id")
             Grid.DataSource = BasicTalbe.S_CityDt
             GV.Columns(1).SummaryItem.DisplayFormat = BasicTalbe.S_CityDt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = BasicTalbe.S_CityDt.Rows.Count
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Catch ex As Exception
             MsgBox(Err.Description)
             Exit Function

@@ -14,7 +14,7 @@ Public Class FormClientList
             Else
                 Grid.DataSource = BasicTalbe.S_ClientDt
                 GV.Columns.Item(1).SummaryItem.DisplayFormat = BasicTalbe.S_ClientDt.Rows.Count
-                GV.Columns.Item(1).SummaryItem.SummaryType = BasicTalbe.S_ClientDt.Rows.Count
+                GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             End If
         Catch ex As Exception : MsgBox(Err.Description)
         End Try
@@ -69,7 +69,7 @@ Public Class FormClientList
             dt = da.Info("*", selstr, " order by id")
             Grid.DataSource = dt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Grid.Focus()
             ' Clears the filter so that a later refresh through search() loads the full list
@@ -172,7 +172,7 @@ Public Class FormClientList
             BasicTalbe.S_ClientDt = da.Info("*", selstr, " order by id")
             Grid.DataSource = BasicTalbe.S_ClientDt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = BasicTalbe.S_ClientDt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = BasicTalbe.S_ClientDt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Catch ex As Exception : MsgBox(Err.Description)
         End Try
     End Function

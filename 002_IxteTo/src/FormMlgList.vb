@@ -76,7 +76,7 @@ Public Class FormMlgList
             dt = da.Info("*", selstr, " order by id")
             Grid.DataSource = dt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = dt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Grid.Focus()
             ' Cleared last, so the next query or search() starts from no conditions.
@@ -200,7 +200,7 @@ Public Class FormMlgList
             S_MlgDt = da.Info("*", selstr, " order by id")
             Grid.DataSource = S_MlgDt
             GV.Columns.Item(1).SummaryItem.DisplayFormat = S_MlgDt.Rows.Count
-            GV.Columns.Item(1).SummaryItem.SummaryType = S_MlgDt.Rows.Count
+            GV.Columns.Item(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

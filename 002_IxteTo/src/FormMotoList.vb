@@ -40,7 +40,7 @@ Public Class FormMotoList
             Else
                 Me.Grid.DataSource = BasicTalbe.S_MotoDt
                 Me.GV.Columns(1).SummaryItem.DisplayFormat = BasicTalbe.S_MotoDt.Rows.Count
-                Me.GV.Columns(1).SummaryItem.SummaryType = BasicTalbe.S_MotoDt.Rows.Count
+                Me.GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             End If
         Catch Ex As Exception
             MsgBox(Err.Description)
@@ -104,7 +104,7 @@ Public Class FormMotoList
             dt = Me.da.Info("*", selstr, " order by id")
             Me.Grid.DataSource = dt
             Me.GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            Me.GV.Columns(1).SummaryItem.SummaryType = dt.Rows.Count
+            Me.GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Me.Grid.Focus()
 
@@ -214,7 +214,7 @@ Public Class FormMotoList
             BasicTalbe.S_MotoDt = da.Info("*", selstr, " order by id")
             Me.Grid.DataSource = BasicTalbe.S_MotoDt
             Me.GV.Columns(1).SummaryItem.DisplayFormat = BasicTalbe.S_MotoDt.Rows.Count
-            Me.GV.Columns(1).SummaryItem.SummaryType = BasicTalbe.S_MotoDt.Rows.Count
+            Me.GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             Exit Function
         Catch Ex As Exception
             MsgBox(Err.Description)

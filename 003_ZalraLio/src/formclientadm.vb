@@ -38,7 +38,7 @@ Public Class FormClientAdm
             ' Columns(1) is the code column, so the footer under it shows the number of loaded
             ' rows.
             GV.Columns(1).SummaryItem.DisplayFormat = dt.Rows.Count
-            GV.Columns(1).SummaryItem.SummaryType = CType(dt.Rows.Count, DevExpress.Data.SummaryItemType)
+            GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
         Catch exp As Exception
             MsgBox(Err.Description)
