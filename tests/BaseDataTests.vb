@@ -206,6 +206,7 @@ Public Class BaseDataTests
         Ui.Click(l, "b_add")
         l.GV.FocusedRowHandle = 0
         Ui.OnShown(Of FormMailInfo)(Sub(f)
+            f.t3.Text = "it's"
             f.t4.Text = "smtp9"
             Ui.Click(f, "b_save")
         End Sub)
@@ -213,7 +214,7 @@ Public Class BaseDataTests
         l.GV.ClearSelection() : l.GV.SelectRow(1)
         Dialogs.Answers.Enqueue(DialogResult.Yes)
         Ui.Click(l, "b_delete")
-        Assert.Equal("a@x.test a p smtp9 0|b@x.test   smtp2 1", Ui.Rows("select email||' '||username||' '||pwd||' '||mailserver||' '||isdel from mailset order by id"))
+        Assert.Equal("a@x.test a it's smtp9 0|b@x.test   smtp2 1", Ui.Rows("select email||' '||username||' '||pwd||' '||mailserver||' '||isdel from mailset order by id"))
         Assert.Equal(1, l.GV.RowCount)
     End Sub
 

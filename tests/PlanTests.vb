@@ -99,6 +99,9 @@ Public Class PlanTests
                                                                      Handler(m, "Grid_DoubleClick")
                                                                  End Sub)
                                   Handler(p, "be_MotorNO_ButtonClick1")
+                                  ' 再开车辆选择而不选就关上, 载重与体积不变
+                                  OnOpen(Of IxteTo.FormMotoList)(Sub(m) m.b_exit.PerformClick())
+                                  Handler(p, "be_MotorNO_ButtonClick1")
                                   p.be_driver.Text = "张三"
                                   p.BE_Des.Text = "Hangzhou"
                                   p.BE_Dep.Text = "Nanjing"
@@ -455,6 +458,10 @@ Public Class PlanTests
                                       s.t_senddate1.Text = "2024-05-01"
                                       s.t_senddate2.Text = "2024-05-03"
                                   End Sub))
+        ' 退出选货窗口: 上次的条件不变
+        OnOpen(Of SelectCargo)(Sub(s) s.Quit.PerformClick())
+        a.Select1.PerformClick()
+        Assert.Equal("DD1", Cells(a.GV1, "orderNO"))
         Assert.Empty(Dialogs.Messages)
         a.Close()
     End Sub

@@ -31,19 +31,21 @@ Public Class PriceTests
         list.Close()
     End Sub
 
-    ' P1 范围: 体积/重量要最大值且不小于最小值; 整车的上下限一律存 0
+    ' P1 范围: 体积/重量要最小值、最大值且不小于最小值; 整车的上下限一律存 0
     <Fact>
     Public Sub RangeMustHoldForVolumeAndWeightOnly()
         Dim f As New FormPriceInfo
         f.Show()
         Fill(f, "t_pricename=x", "s_transportType=国内", "t_des=北京", "t_dep=上海", "s_pricetype=重量", "t_min=100", "t_max=50", "t_price=2")
         f.b_save.PerformClick()
+        Fill(f, "t_min=")
+        f.b_save.PerformClick()
         Fill(f, "t_max=0")
         f.b_save.PerformClick()
         Fill(f, "s_pricetype=整车", "t_min=5", "t_max=1")
         Dialogs.Answers.Enqueue(DialogResult.No)
         f.b_save.PerformClick()
-        Assert.Equal(New String() {"最大值必须大于或等于最小值！", "请输入重量最大值！", "保存成功，是否继续使用窗口？"}, Dialogs.Messages.ToArray())
+        Assert.Equal(New String() {"最大值必须大于或等于最小值！", "请输入重量最小值！", "请输入重量最大值！", "保存成功，是否继续使用窗口？"}, Dialogs.Messages.ToArray())
         Assert.Equal("0|0", String.Join("|", TestDb.Query("select minvalue,maxvalue from AutoPriceInfo where pricename='x'").Rows(0).ItemArray))
         f.Close()
     End Sub
