@@ -10,7 +10,7 @@ Public Class MailSetDB
         DB.Dispose()
 
     End Function
-    Private Function Esc(ByVal s As String) As String
+    Private Function SqlText(ByVal s As String) As String
         Return Replace(s, "'", "''")
     End Function
     Public Sub save(ByVal id As String, ByVal email As String, ByVal username As String, ByVal pwd As String, ByVal mailserver As String)
@@ -18,11 +18,11 @@ Public Class MailSetDB
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
         If id = 0 Then
-            sqlstr = "insert into mailset (email ,username ,pwd ,mailserver) values ('" & Esc(email) & "','" & Esc(username) & "','" & Esc(pwd) & "','" & Esc(mailserver) & "')"
+            sqlstr = "insert into mailset (email ,username ,pwd ,mailserver) values ('" & SqlText(email) & "','" & SqlText(username) & "','" & SqlText(pwd) & "','" & SqlText(mailserver) & "')"
 
         End If
         If id > 0 Then
-            sqlstr = "update mailset set email='" & Esc(email) & "',username='" & Esc(username) & "',pwd='" & Esc(pwd) & "',mailserver='" & Esc(mailserver) & "' where id=" & id
+            sqlstr = "update mailset set email='" & SqlText(email) & "',username='" & SqlText(username) & "',pwd='" & SqlText(pwd) & "',mailserver='" & SqlText(mailserver) & "' where id=" & id
         End If
         DB = New DBOP.DBOP
         DB.Update(sqlstr)

@@ -41,12 +41,12 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + Esc(orderNo) + "','" + Esc(custNo) + "','" + Esc(transportType) + "','" + Esc(des) + "','" + _
-                               Esc(dep) + "','" + Esc(mlg) + "','" + Esc(takeTime) + "','" + Esc(sendTime) + "','" + Esc(cargoType) + "','" + Esc(cargoName) + "','" + _
-                               Esc(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Esc(priceType) + "'," + Price + ",'" + Esc(opType) + "','" + Esc(paytype) + "','" + Esc(sales) + "','" + _
-                               Esc(agentNo) + "','" + Esc(agentName) + "','" + Esc(consignorNo) + "','" + Esc(consignorName) + "','" + Esc(consignorTel) + "','" + Esc(consignorAddr) + "','" + Esc(consignorMan) + "','" + _
-                               Esc(consigneeNo) + "','" + Esc(consigneeName) + "','" + Esc(consigneeTel) + "','" + Esc(consigneeAddr) + "','" + Esc(consigneeman) + "','" + Esc(mem) + "','" + Esc(inptuser) + "','" + Esc(motoNo) + "','" + Esc(driverName) + "','" + Esc(partyName) + "','" + Esc(driverTel) + "','" & _
-                               Esc(csNo) & "','" & Esc(csName) & "','" & Esc(otherNo) & "','" & Esc(otherName) & "')"
+                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + SqlText(orderNo) + "','" + SqlText(custNo) + "','" + SqlText(transportType) + "','" + SqlText(des) + "','" + _
+                               SqlText(dep) + "','" + SqlText(mlg) + "','" + SqlText(takeTime) + "','" + SqlText(sendTime) + "','" + SqlText(cargoType) + "','" + SqlText(cargoName) + "','" + _
+                               SqlText(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + SqlText(priceType) + "'," + Price + ",'" + SqlText(opType) + "','" + SqlText(paytype) + "','" + SqlText(sales) + "','" + _
+                               SqlText(agentNo) + "','" + SqlText(agentName) + "','" + SqlText(consignorNo) + "','" + SqlText(consignorName) + "','" + SqlText(consignorTel) + "','" + SqlText(consignorAddr) + "','" + SqlText(consignorMan) + "','" + _
+                               SqlText(consigneeNo) + "','" + SqlText(consigneeName) + "','" + SqlText(consigneeTel) + "','" + SqlText(consigneeAddr) + "','" + SqlText(consigneeman) + "','" + SqlText(mem) + "','" + SqlText(inptuser) + "','" + SqlText(motoNo) + "','" + SqlText(driverName) + "','" + SqlText(partyName) + "','" + SqlText(driverTel) + "','" & _
+                               SqlText(csNo) & "','" & SqlText(csName) & "','" & SqlText(otherNo) & "','" & SqlText(otherName) & "')"
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -67,16 +67,16 @@ Public Class OrderInfoDB
                       ByVal driverTel As String, ByVal csNo As String, _
                       ByVal csName As String, ByVal otherNo As String, ByVal otherName As String, _
                       ByVal selectstr As String)
-        Dim sqlstr As String = "update OrderInfo set orderNo ='" + Esc(orderNo) + "',custNo ='" + Esc(custNo) + "',transportType ='" + Esc(transportType) + "',des ='" + Esc(des) + _
-                               "',dep ='" + Esc(dep) + "',mlg ='" + Esc(mlg) + "',takeTime ='" + Esc(takeTime) + "',sendTime ='" + Esc(sendTime) + "',cargoType ='" + Esc(cargoType) + _
-                               "',cargoName ='" + Esc(cargoName) + "',package ='" + Esc(package) + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
-                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + Esc(priceType) + "',Price ='" + Esc(Price) + _
-                               "',opType ='" + Esc(opType) + "',paytype ='" + Esc(paytype) + "',sales ='" + Esc(sales) + "',agentNo ='" + Esc(agentNo) + "',agentName ='" + Esc(agentName) + _
-                               "',consignorNo ='" + Esc(consignorNo) + "',consignorName ='" + Esc(consignorName) + "',consignorTel ='" + Esc(consignorTel) + _
-                               "',consignorAddr ='" + Esc(consignorAddr) + "',consignorMan ='" + Esc(consignorMan) + "',consigneeNo ='" + Esc(consigneeNo) + "',consigneeName ='" + Esc(consigneeName) + _
-                               "',consigneeTel ='" + Esc(consigneeTel) + "',consigneeAddr ='" + Esc(consigneeAddr) + "',consigneeman ='" + Esc(consigneeman) + "',mem ='" + Esc(mem) + _
-                               "',updtuser ='" + Esc(updtuser) + "',updtdate ='" + CStr(Now) + "',motoNo ='" + Esc(motoNo) + "',driverName ='" + Esc(driverName) + _
-                               "',partyName ='" + Esc(partyName) + "',driverTel='" + Esc(driverTel) + "',csNo='" & Esc(csNo) & "',csname='" & Esc(csName) & "',otherNo='" & Esc(otherNo) & "',otherName='" & Esc(otherName) & "',needupload=0 where " + selectstr
+        Dim sqlstr As String = "update OrderInfo set orderNo ='" + SqlText(orderNo) + "',custNo ='" + SqlText(custNo) + "',transportType ='" + SqlText(transportType) + "',des ='" + SqlText(des) + _
+                               "',dep ='" + SqlText(dep) + "',mlg ='" + SqlText(mlg) + "',takeTime ='" + SqlText(takeTime) + "',sendTime ='" + SqlText(sendTime) + "',cargoType ='" + SqlText(cargoType) + _
+                               "',cargoName ='" + SqlText(cargoName) + "',package ='" + SqlText(package) + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
+                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + SqlText(priceType) + "',Price ='" + SqlText(Price) + _
+                               "',opType ='" + SqlText(opType) + "',paytype ='" + SqlText(paytype) + "',sales ='" + SqlText(sales) + "',agentNo ='" + SqlText(agentNo) + "',agentName ='" + SqlText(agentName) + _
+                               "',consignorNo ='" + SqlText(consignorNo) + "',consignorName ='" + SqlText(consignorName) + "',consignorTel ='" + SqlText(consignorTel) + _
+                               "',consignorAddr ='" + SqlText(consignorAddr) + "',consignorMan ='" + SqlText(consignorMan) + "',consigneeNo ='" + SqlText(consigneeNo) + "',consigneeName ='" + SqlText(consigneeName) + _
+                               "',consigneeTel ='" + SqlText(consigneeTel) + "',consigneeAddr ='" + SqlText(consigneeAddr) + "',consigneeman ='" + SqlText(consigneeman) + "',mem ='" + SqlText(mem) + _
+                               "',updtuser ='" + SqlText(updtuser) + "',updtdate ='" + CStr(Now) + "',motoNo ='" + SqlText(motoNo) + "',driverName ='" + SqlText(driverName) + _
+                               "',partyName ='" + SqlText(partyName) + "',driverTel='" + SqlText(driverTel) + "',csNo='" & SqlText(csNo) & "',csname='" & SqlText(csName) & "',otherNo='" & SqlText(otherNo) & "',otherName='" & SqlText(otherName) & "',needupload=0 where " + selectstr
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -102,14 +102,14 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + Esc(orderNo) + "','" + Esc(custNo) + "','" + _
-                               Esc(transportType) + "','" + Esc(des) + "','" + _
-                               Esc(dep) + "','" + Esc(mlg) + "','" + Esc(takeTime) + "','" + Esc(sendTime) + "','" + Esc(cargoType) + "','" + Esc(cargoName) + "','" + _
-                               Esc(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Esc(priceType) + "'," + Price + ",'" + Esc(opType) + "','" + _
-                               Esc(paytype) + "','" + Esc(sales) + "','" + Esc(agentNo) + "','" + Esc(agentName) + "','" + Esc(consignorNo) + "','" + Esc(consignorName) + "','" + Esc(consignorTel) + "','" + Esc(consignorAddr) + "','" + Esc(consignorMan) + "','" + _
-                               Esc(consigneeNo) + "','" + Esc(consigneeName) + "','" + Esc(consigneeTel) + "','" + Esc(consigneeAddr) + "','" + Esc(consigneeman) + "','" + Esc(mem) + "','" + Esc(inptuser) + "','" + Esc(motoNo) + "','" + Esc(driverName) + "','" + _
-                               Esc(partyName) + "','" + Esc(driverTel) + "','" + Esc(motoGoTime) + "','" + Esc(SignTime) + "','" + _
-                               Esc(SignName) + "','" + Esc(SignMem) + "','" + Esc(orderState) + "','" & Esc(csNo) & "','" & Esc(csName) & "')"
+                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + SqlText(orderNo) + "','" + SqlText(custNo) + "','" + _
+                               SqlText(transportType) + "','" + SqlText(des) + "','" + _
+                               SqlText(dep) + "','" + SqlText(mlg) + "','" + SqlText(takeTime) + "','" + SqlText(sendTime) + "','" + SqlText(cargoType) + "','" + SqlText(cargoName) + "','" + _
+                               SqlText(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + SqlText(priceType) + "'," + Price + ",'" + SqlText(opType) + "','" + _
+                               SqlText(paytype) + "','" + SqlText(sales) + "','" + SqlText(agentNo) + "','" + SqlText(agentName) + "','" + SqlText(consignorNo) + "','" + SqlText(consignorName) + "','" + SqlText(consignorTel) + "','" + SqlText(consignorAddr) + "','" + SqlText(consignorMan) + "','" + _
+                               SqlText(consigneeNo) + "','" + SqlText(consigneeName) + "','" + SqlText(consigneeTel) + "','" + SqlText(consigneeAddr) + "','" + SqlText(consigneeman) + "','" + SqlText(mem) + "','" + SqlText(inptuser) + "','" + SqlText(motoNo) + "','" + SqlText(driverName) + "','" + _
+                               SqlText(partyName) + "','" + SqlText(driverTel) + "','" + SqlText(motoGoTime) + "','" + SqlText(SignTime) + "','" + _
+                               SqlText(SignName) + "','" + SqlText(SignMem) + "','" + SqlText(orderState) + "','" & SqlText(csNo) & "','" & SqlText(csName) & "')"
         Dim dbop1 As New DBOP.DBOPUP.DBOPUP
 
         dbop1.Update(sqlstr)
@@ -117,7 +117,7 @@ Public Class OrderInfoDB
         dbop1.Dispose()
     End Function
 
-    Private Function Esc(ByVal s As String) As String
+    Private Function SqlText(ByVal s As String) As String
         If s Is Nothing Then Return s
         Return s.Replace("'", "''")
     End Function

@@ -32,10 +32,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & sqlText(orderNo) & "',feeTypeNo='" & sqlText(feetypeNo) & "', feetypename= '" & sqlText(feetypeName) & "',  customerno ='" & sqlText(customerNo) & "' ,customername= '" & sqlText(customerName) & "', debit= " & sqlNumber(debit) & ", credit= " & sqlNumber(credit) & ", memo1 ='" & sqlText(memo) & "' ,inputperson ='" & sqlText(inputperson) & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & SqlText(orderNo) & "',feeTypeNo='" & SqlText(feetypeNo) & "', feetypename= '" & SqlText(feetypeName) & "',  customerno ='" & SqlText(customerNo) & "' ,customername= '" & SqlText(customerName) & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & SqlText(memo) & "' ,inputperson ='" & SqlText(inputperson) & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & sqlText(orderNo) & "','" & sqlText(feetypeNo) & "','" & sqlText(feetypeName) & "','" & sqlText(customerNo) & "','" & sqlText(customerName) & "'," & sqlNumber(debit) & "," & sqlNumber(credit) & ",'" & sqlText(memo) & "','" & sqlText(inputperson) & "')"
+                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & SqlText(orderNo) & "','" & SqlText(feetypeNo) & "','" & SqlText(feetypeName) & "','" & SqlText(customerNo) & "','" & SqlText(customerName) & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & SqlText(memo) & "','" & SqlText(inputperson) & "')"
 
             End If
 
@@ -53,10 +53,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & sqlText(orderNo) & "', feetypeno='" & sqlText(feetypeNo) & "', feetypename= '" & sqlText(feetypeName) & "',  customerno ='" & sqlText(customerNo) & "' ,customername= '" & sqlText(customerName) & "', debit= " & sqlNumber(debit) & ", credit= " & sqlNumber(credit) & ", memo1 ='" & sqlText(memo) & "' ,inputperson ='" & sqlText(inputperson) & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & SqlText(orderNo) & "', feetypeno='" & SqlText(feetypeNo) & "', feetypename= '" & SqlText(feetypeName) & "',  customerno ='" & SqlText(customerNo) & "' ,customername= '" & SqlText(customerName) & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & SqlText(memo) & "' ,inputperson ='" & SqlText(inputperson) & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & sqlText(orderNo) & "','" & sqlText(feetypeNo) & "','" & sqlText(feetypeName) & "','" & sqlText(customerNo) & "','" & sqlText(customerName) & "'," & sqlNumber(debit) & "," & sqlNumber(credit) & ",'" & sqlText(memo) & "','" & sqlText(inputperson) & "')"
+                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & SqlText(orderNo) & "','" & SqlText(feetypeNo) & "','" & SqlText(feetypeName) & "','" & SqlText(customerNo) & "','" & SqlText(customerName) & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & SqlText(memo) & "','" & SqlText(inputperson) & "')"
 
             End If
 
@@ -68,12 +68,12 @@ Public Class feeTypeDB
         End Try
     End Function
 
-    Private Shared Function sqlText(ByVal s As String) As String
+    Private Shared Function SqlText(ByVal s As String) As String
         If s Is Nothing Then Return ""
         Return s.Replace("'", "''")
     End Function
 
-    Private Shared Function sqlNumber(ByVal s As String) As String
+    Private Shared Function SqlNumber(ByVal s As String) As String
         Return CDec(s).ToString(Globalization.CultureInfo.InvariantCulture)
     End Function
 
