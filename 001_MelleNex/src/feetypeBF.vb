@@ -20,10 +20,9 @@ Public Class feetypeBF
         Dim oSJ As New IxteTo.StrJudge
         If StrJudge.Empty(orderNo, "订单号不能为空") Then Exit Function
         If StrJudge.Empty(feetype, "费用类型不能为空") Then Exit Function
-        ' The two combined values split in opposite orders: fee type puts the name on the left,
-        ' customer puts the number on the left.
-        feetypeno = StrOp.RightStr(feetype)
-        feetypename = StrOp.LeftStr(feetype)
+        ' Both combined values put the number on the left and the name on the right.
+        feetypeno = StrOp.LeftStr(feetype)
+        feetypename = StrOp.RightStr(feetype)
 
         If StrJudge.Empty(customer, "帐单对象不能为空") Then Exit Function
         customerno1 = StrOp.LeftStr(customer)
@@ -44,7 +43,7 @@ Public Class feetypeBF
 
         oSJ = Nothing
         Dim db As New TalvaRix.feeTypeDB
-        addFee = db.addFee(id, orderNo, feetypename, feetypeno, customerno1, customername, debit, credit, memo, PublicInfo.UserInfo.UserName)
+        addFee = db.addFee(id, orderNo, feetypeno, feetypename, customerno1, customername, debit, credit, memo, PublicInfo.UserInfo.UserName)
     End Function
     ''' <summary>
     ''' Writes two new rows that copy the original's order, fee type, customer, memo and direction,
