@@ -42,8 +42,8 @@ Public Class AutoPrice
         If StrJudge.Empty(des, "始发地") Then Exit Function
         If StrJudge.Empty(dep, "目的地") Then Exit Function
         If StrJudge.Empty(pricetype, "报价方式") Then Exit Function
-        ' Only volume and weight quotes use a range. max must be nonzero and at least min, so min
-        ' 10 with max 5 is rejected.
+        ' Only volume and weight quotes use a range. max must be nonzero, min filled in, and max
+        ' at least min, so min 10 with max 5 is rejected.
         If pricetype = "体积" Or pricetype = "重量" Then
             If StrJudge.Zero(max, pricetype & "最大值") Then Exit Function
             If StrJudge.Empty(min, pricetype & "最小值") Then Exit Function

@@ -155,7 +155,7 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        ' Undefined values (code assigns row counts) are kept and simply compute nothing.
+        ' Undefined values are kept and simply compute nothing.
         Public Property SummaryType As DevExpress.Data.SummaryItemType
             Get
                 Return mType
