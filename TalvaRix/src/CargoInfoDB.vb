@@ -26,7 +26,7 @@ Public Class CargoInfoDB
     Public Sub Insert(ByVal orderno As String, ByVal cargoname As String, ByVal package As String, ByVal pcs As String, ByVal wt As String, ByVal vol As String, ByVal length As String, ByVal width As String, ByVal height As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr, sqlstr1 As String
-        sqlstr = "insert into OrderCargo (orderno ,cargoname ,package ,pcs ,wt ,vol ,length ,width ,height ,mem ,inptuser) values ('" & SqlText(orderno) & "','" & SqlText(cargoname) & "','" & SqlText(package) & "','" & SqlText(pcs) & "','" & SqlText(wt) & "','" & SqlText(vol) & "','" & SqlText(length) & "','" & SqlText(width) & "','" & SqlText(height) & "','" & SqlText(mem) & "','" & SqlText(inptuser) & "')"
+        sqlstr = "insert into OrderCargo (orderno ,cargoname ,package ,pcs ,wt ,vol ,length ,width ,height ,mem ,inptuser) values ('" & Replace(orderno, "'", "''") & "','" & Replace(cargoname, "'", "''") & "','" & Replace(package, "'", "''") & "','" & Replace(pcs, "'", "''") & "','" & Replace(wt, "'", "''") & "','" & Replace(vol, "'", "''") & "','" & Replace(length, "'", "''") & "','" & Replace(width, "'", "''") & "','" & Replace(height, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
         sqlstr1 = "update orderinfo set needupload=0 where isdel=0 and orderno='" & orderno & "'"
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -47,7 +47,7 @@ Public Class CargoInfoDB
     Public Sub Update(ByVal orderno As String, ByVal cargoname As String, ByVal package As String, ByVal pcs As String, ByVal wt As String, ByVal vol As String, ByVal length As String, ByVal width As String, ByVal height As String, ByVal mem As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr, sqlstr1 As String
-        sqlstr = "update OrderCargo set orderno ='" & SqlText(orderno) & "',cargoname ='" & SqlText(cargoname) & "',package ='" & SqlText(package) & "',pcs ='" & SqlText(pcs) & "',wt ='" & SqlText(wt) & "',vol ='" & SqlText(vol) & "',length ='" & SqlText(length) & "',width ='" & SqlText(width) & "',height ='" & SqlText(height) & "',mem ='" & SqlText(mem) & "',updtdate ='" & Now() & "',updtuser='" & SqlText(updtuser) & "' where " & selectstr
+        sqlstr = "update OrderCargo set orderno ='" & Replace(orderno, "'", "''") & "',cargoname ='" & Replace(cargoname, "'", "''") & "',package ='" & Replace(package, "'", "''") & "',pcs ='" & Replace(pcs, "'", "''") & "',wt ='" & Replace(wt, "'", "''") & "',vol ='" & Replace(vol, "'", "''") & "',length ='" & Replace(length, "'", "''") & "',width ='" & Replace(width, "'", "''") & "',height ='" & Replace(height, "'", "''") & "',mem ='" & Replace(mem, "'", "''") & "',updtdate ='" & Now() & "',updtuser='" & Replace(updtuser, "'", "''") & "' where " & selectstr
         sqlstr1 = "update orderinfo set needupload=0 where isdel=0 and orderno='" & orderno & "'"
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -55,8 +55,4 @@ Public Class CargoInfoDB
         DB.close()
         DB.Dispose()
     End Sub
-    Private Function SqlText(ByVal s As String) As String
-        If s Is Nothing Then Return s
-        Return s.Replace("'", "''")
-    End Function
 End Class

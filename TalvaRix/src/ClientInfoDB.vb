@@ -17,7 +17,7 @@ Public Class ClientInfoDB
     Public Sub Insert(ByVal code As String, ByVal company As String, ByVal type As String, ByVal addr As String, ByVal man As String, ByVal tel As String, ByVal fax As String, ByVal email As String, ByVal mem As String, ByVal mnemonic As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into ClientInfo (code ,company ,type,addr ,man ,tel ,fax ,email,mem,inptuser,mnemonic) values ('" & SqlText(code) & "','" & SqlText(company) & "','" & SqlText(type) & "','" & SqlText(addr) & "','" & SqlText(man) & "','" & SqlText(tel) & "','" & SqlText(fax) & "','" & SqlText(email) & "','" & SqlText(mem) & "','" & SqlText(inptuser) & "','" & SqlText(mnemonic) & "')"
+        sqlstr = "insert into ClientInfo (code ,company ,type,addr ,man ,tel ,fax ,email,mem,inptuser,mnemonic) values ('" & Replace(code, "'", "''") & "','" & Replace(company, "'", "''") & "','" & Replace(type, "'", "''") & "','" & Replace(addr, "'", "''") & "','" & Replace(man, "'", "''") & "','" & Replace(tel, "'", "''") & "','" & Replace(fax, "'", "''") & "','" & Replace(email, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "','" & Replace(mnemonic, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -27,16 +27,11 @@ Public Class ClientInfoDB
     Public Sub Update(ByVal code As String, ByVal company As String, ByVal type As String, ByVal addr As String, ByVal man As String, ByVal tel As String, ByVal fax As String, ByVal email As String, ByVal mem As String, ByVal mnemonic As String, ByVal updtuser As String, ByVal selectstr As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "update ClientInfo set code ='" & SqlText(code) & "',company ='" & SqlText(company) & "',type='" & SqlText(type) & "',addr ='" & SqlText(addr) & "',man ='" & SqlText(man) & "',tel ='" & SqlText(tel) & "',fax ='" & SqlText(fax) & "',email ='" & SqlText(email) & "',mem ='" & SqlText(mem) & "',mnemonic ='" & SqlText(mnemonic) & "',updtuser ='" & SqlText(updtuser) & "',updtdate ='" & Now() & "' where " & selectstr
+        sqlstr = "update ClientInfo set code ='" & Replace(code, "'", "''") & "',company ='" & Replace(company, "'", "''") & "',type='" & Replace(type, "'", "''") & "',addr ='" & Replace(addr, "'", "''") & "',man ='" & Replace(man, "'", "''") & "',tel ='" & Replace(tel, "'", "''") & "',fax ='" & Replace(fax, "'", "''") & "',email ='" & Replace(email, "'", "''") & "',mem ='" & Replace(mem, "'", "''") & "',mnemonic ='" & Replace(mnemonic, "'", "''") & "',updtuser ='" & Replace(updtuser, "'", "''") & "',updtdate ='" & Now() & "' where " & selectstr
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
         DB.close()
         DB.Dispose()
     End Sub
-
-    Private Function SqlText(ByVal s As String) As String
-        If s Is Nothing Then Return s
-        Return s.Replace("'", "''")
-    End Function
 
 End Class

@@ -10,19 +10,16 @@ Public Class MailSetDB
         DB.Dispose()
 
     End Function
-    Private Function SqlText(ByVal s As String) As String
-        Return Replace(s, "'", "''")
-    End Function
     Public Sub save(ByVal id As String, ByVal email As String, ByVal username As String, ByVal pwd As String, ByVal mailserver As String)
 
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
         If id = 0 Then
-            sqlstr = "insert into mailset (email ,username ,pwd ,mailserver) values ('" & SqlText(email) & "','" & SqlText(username) & "','" & SqlText(pwd) & "','" & SqlText(mailserver) & "')"
+            sqlstr = "insert into mailset (email ,username ,pwd ,mailserver) values ('" & Replace(email, "'", "''") & "','" & Replace(username, "'", "''") & "','" & Replace(pwd, "'", "''") & "','" & Replace(mailserver, "'", "''") & "')"
 
         End If
         If id > 0 Then
-            sqlstr = "update mailset set email='" & SqlText(email) & "',username='" & SqlText(username) & "',pwd='" & SqlText(pwd) & "',mailserver='" & SqlText(mailserver) & "' where id=" & id
+            sqlstr = "update mailset set email='" & Replace(email, "'", "''") & "',username='" & Replace(username, "'", "''") & "',pwd='" & Replace(pwd, "'", "''") & "',mailserver='" & Replace(mailserver, "'", "''") & "' where id=" & id
         End If
         DB = New DBOP.DBOP
         DB.Update(sqlstr)

@@ -41,12 +41,12 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + SqlText(orderNo) + "','" + SqlText(custNo) + "','" + SqlText(transportType) + "','" + SqlText(des) + "','" + _
-                               SqlText(dep) + "','" + SqlText(mlg) + "','" + SqlText(takeTime) + "','" + SqlText(sendTime) + "','" + SqlText(cargoType) + "','" + SqlText(cargoName) + "','" + _
-                               SqlText(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + SqlText(priceType) + "'," + Price + ",'" + SqlText(opType) + "','" + SqlText(paytype) + "','" + SqlText(sales) + "','" + _
-                               SqlText(agentNo) + "','" + SqlText(agentName) + "','" + SqlText(consignorNo) + "','" + SqlText(consignorName) + "','" + SqlText(consignorTel) + "','" + SqlText(consignorAddr) + "','" + SqlText(consignorMan) + "','" + _
-                               SqlText(consigneeNo) + "','" + SqlText(consigneeName) + "','" + SqlText(consigneeTel) + "','" + SqlText(consigneeAddr) + "','" + SqlText(consigneeman) + "','" + SqlText(mem) + "','" + SqlText(inptuser) + "','" + SqlText(motoNo) + "','" + SqlText(driverName) + "','" + SqlText(partyName) + "','" + SqlText(driverTel) + "','" & _
-                               SqlText(csNo) & "','" & SqlText(csName) & "','" & SqlText(otherNo) & "','" & SqlText(otherName) & "')"
+                               "driverName ,partyName ,driverTel,csNo,csName,otherNo,otherName) values ('" + Replace(orderNo, "'", "''") + "','" + Replace(custNo, "'", "''") + "','" + Replace(transportType, "'", "''") + "','" + Replace(des, "'", "''") + "','" + _
+                               Replace(dep, "'", "''") + "','" + Replace(mlg, "'", "''") + "','" + Replace(takeTime, "'", "''") + "','" + Replace(sendTime, "'", "''") + "','" + Replace(cargoType, "'", "''") + "','" + Replace(cargoName, "'", "''") + "','" + _
+                               Replace(package, "'", "''") + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Replace(priceType, "'", "''") + "'," + Price + ",'" + Replace(opType, "'", "''") + "','" + Replace(paytype, "'", "''") + "','" + Replace(sales, "'", "''") + "','" + _
+                               Replace(agentNo, "'", "''") + "','" + Replace(agentName, "'", "''") + "','" + Replace(consignorNo, "'", "''") + "','" + Replace(consignorName, "'", "''") + "','" + Replace(consignorTel, "'", "''") + "','" + Replace(consignorAddr, "'", "''") + "','" + Replace(consignorMan, "'", "''") + "','" + _
+                               Replace(consigneeNo, "'", "''") + "','" + Replace(consigneeName, "'", "''") + "','" + Replace(consigneeTel, "'", "''") + "','" + Replace(consigneeAddr, "'", "''") + "','" + Replace(consigneeman, "'", "''") + "','" + Replace(mem, "'", "''") + "','" + Replace(inptuser, "'", "''") + "','" + Replace(motoNo, "'", "''") + "','" + Replace(driverName, "'", "''") + "','" + Replace(partyName, "'", "''") + "','" + Replace(driverTel, "'", "''") + "','" & _
+                               Replace(csNo, "'", "''") & "','" & Replace(csName, "'", "''") & "','" & Replace(otherNo, "'", "''") & "','" & Replace(otherName, "'", "''") & "')"
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -67,16 +67,16 @@ Public Class OrderInfoDB
                       ByVal driverTel As String, ByVal csNo As String, _
                       ByVal csName As String, ByVal otherNo As String, ByVal otherName As String, _
                       ByVal selectstr As String)
-        Dim sqlstr As String = "update OrderInfo set orderNo ='" + SqlText(orderNo) + "',custNo ='" + SqlText(custNo) + "',transportType ='" + SqlText(transportType) + "',des ='" + SqlText(des) + _
-                               "',dep ='" + SqlText(dep) + "',mlg ='" + SqlText(mlg) + "',takeTime ='" + SqlText(takeTime) + "',sendTime ='" + SqlText(sendTime) + "',cargoType ='" + SqlText(cargoType) + _
-                               "',cargoName ='" + SqlText(cargoName) + "',package ='" + SqlText(package) + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
-                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + SqlText(priceType) + "',Price ='" + SqlText(Price) + _
-                               "',opType ='" + SqlText(opType) + "',paytype ='" + SqlText(paytype) + "',sales ='" + SqlText(sales) + "',agentNo ='" + SqlText(agentNo) + "',agentName ='" + SqlText(agentName) + _
-                               "',consignorNo ='" + SqlText(consignorNo) + "',consignorName ='" + SqlText(consignorName) + "',consignorTel ='" + SqlText(consignorTel) + _
-                               "',consignorAddr ='" + SqlText(consignorAddr) + "',consignorMan ='" + SqlText(consignorMan) + "',consigneeNo ='" + SqlText(consigneeNo) + "',consigneeName ='" + SqlText(consigneeName) + _
-                               "',consigneeTel ='" + SqlText(consigneeTel) + "',consigneeAddr ='" + SqlText(consigneeAddr) + "',consigneeman ='" + SqlText(consigneeman) + "',mem ='" + SqlText(mem) + _
-                               "',updtuser ='" + SqlText(updtuser) + "',updtdate ='" + CStr(Now) + "',motoNo ='" + SqlText(motoNo) + "',driverName ='" + SqlText(driverName) + _
-                               "',partyName ='" + SqlText(partyName) + "',driverTel='" + SqlText(driverTel) + "',csNo='" & SqlText(csNo) & "',csname='" & SqlText(csName) & "',otherNo='" & SqlText(otherNo) & "',otherName='" & SqlText(otherName) & "',needupload=0 where " + selectstr
+        Dim sqlstr As String = "update OrderInfo set orderNo ='" + Replace(orderNo, "'", "''") + "',custNo ='" + Replace(custNo, "'", "''") + "',transportType ='" + Replace(transportType, "'", "''") + "',des ='" + Replace(des, "'", "''") + _
+                               "',dep ='" + Replace(dep, "'", "''") + "',mlg ='" + Replace(mlg, "'", "''") + "',takeTime ='" + Replace(takeTime, "'", "''") + "',sendTime ='" + Replace(sendTime, "'", "''") + "',cargoType ='" + Replace(cargoType, "'", "''") + _
+                               "',cargoName ='" + Replace(cargoName, "'", "''") + "',package ='" + Replace(package, "'", "''") + "',pcs =" + pcs + ",vol =" + vol + ",wt =" + wt + _
+                               ",calcVol =" + calcVol + ",calcWt =" + calcWt + ",priceType ='" + Replace(priceType, "'", "''") + "',Price ='" + Replace(Price, "'", "''") + _
+                               "',opType ='" + Replace(opType, "'", "''") + "',paytype ='" + Replace(paytype, "'", "''") + "',sales ='" + Replace(sales, "'", "''") + "',agentNo ='" + Replace(agentNo, "'", "''") + "',agentName ='" + Replace(agentName, "'", "''") + _
+                               "',consignorNo ='" + Replace(consignorNo, "'", "''") + "',consignorName ='" + Replace(consignorName, "'", "''") + "',consignorTel ='" + Replace(consignorTel, "'", "''") + _
+                               "',consignorAddr ='" + Replace(consignorAddr, "'", "''") + "',consignorMan ='" + Replace(consignorMan, "'", "''") + "',consigneeNo ='" + Replace(consigneeNo, "'", "''") + "',consigneeName ='" + Replace(consigneeName, "'", "''") + _
+                               "',consigneeTel ='" + Replace(consigneeTel, "'", "''") + "',consigneeAddr ='" + Replace(consigneeAddr, "'", "''") + "',consigneeman ='" + Replace(consigneeman, "'", "''") + "',mem ='" + Replace(mem, "'", "''") + _
+                               "',updtuser ='" + Replace(updtuser, "'", "''") + "',updtdate ='" + CStr(Now) + "',motoNo ='" + Replace(motoNo, "'", "''") + "',driverName ='" + Replace(driverName, "'", "''") + _
+                               "',partyName ='" + Replace(partyName, "'", "''") + "',driverTel='" + Replace(driverTel, "'", "''") + "',csNo='" & Replace(csNo, "'", "''") & "',csname='" & Replace(csName, "'", "''") & "',otherNo='" & Replace(otherNo, "'", "''") & "',otherName='" & Replace(otherName, "'", "''") & "',needupload=0 where " + selectstr
         dbop.Update(sqlstr)
         dbop.close()
         dbop.Dispose()
@@ -102,23 +102,18 @@ Public Class OrderInfoDB
                                ",package ,pcs ,vol ,wt ,calcVol ,calcWt ,priceType ,Price ,opType ,paytype ,sales ,agentNo ," & _
                                "agentName ,consignorNo ,consignorName ,consignorTel ,consignorAddr ,consignorMan ," & _
                                "consigneeNo ,consigneeName ,consigneeTel ,consigneeAddr ,consigneeman ,mem ,inptuser ,motoNo ," & _
-                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + SqlText(orderNo) + "','" + SqlText(custNo) + "','" + _
-                               SqlText(transportType) + "','" + SqlText(des) + "','" + _
-                               SqlText(dep) + "','" + SqlText(mlg) + "','" + SqlText(takeTime) + "','" + SqlText(sendTime) + "','" + SqlText(cargoType) + "','" + SqlText(cargoName) + "','" + _
-                               SqlText(package) + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + SqlText(priceType) + "'," + Price + ",'" + SqlText(opType) + "','" + _
-                               SqlText(paytype) + "','" + SqlText(sales) + "','" + SqlText(agentNo) + "','" + SqlText(agentName) + "','" + SqlText(consignorNo) + "','" + SqlText(consignorName) + "','" + SqlText(consignorTel) + "','" + SqlText(consignorAddr) + "','" + SqlText(consignorMan) + "','" + _
-                               SqlText(consigneeNo) + "','" + SqlText(consigneeName) + "','" + SqlText(consigneeTel) + "','" + SqlText(consigneeAddr) + "','" + SqlText(consigneeman) + "','" + SqlText(mem) + "','" + SqlText(inptuser) + "','" + SqlText(motoNo) + "','" + SqlText(driverName) + "','" + _
-                               SqlText(partyName) + "','" + SqlText(driverTel) + "','" + SqlText(motoGoTime) + "','" + SqlText(SignTime) + "','" + _
-                               SqlText(SignName) + "','" + SqlText(SignMem) + "','" + SqlText(orderState) + "','" & SqlText(csNo) & "','" & SqlText(csName) & "')"
+                               "driverName ,partyName ,driverTel,motoGoTime ,SignTime ,SignName ,SignMem ,orderState,csNo,csName) values ('" + Replace(orderNo, "'", "''") + "','" + Replace(custNo, "'", "''") + "','" + _
+                               Replace(transportType, "'", "''") + "','" + Replace(des, "'", "''") + "','" + _
+                               Replace(dep, "'", "''") + "','" + Replace(mlg, "'", "''") + "','" + Replace(takeTime, "'", "''") + "','" + Replace(sendTime, "'", "''") + "','" + Replace(cargoType, "'", "''") + "','" + Replace(cargoName, "'", "''") + "','" + _
+                               Replace(package, "'", "''") + "'," + pcs + "," + vol + "," + wt + "," + calcVol + "," + calcWt + ",'" + Replace(priceType, "'", "''") + "'," + Price + ",'" + Replace(opType, "'", "''") + "','" + _
+                               Replace(paytype, "'", "''") + "','" + Replace(sales, "'", "''") + "','" + Replace(agentNo, "'", "''") + "','" + Replace(agentName, "'", "''") + "','" + Replace(consignorNo, "'", "''") + "','" + Replace(consignorName, "'", "''") + "','" + Replace(consignorTel, "'", "''") + "','" + Replace(consignorAddr, "'", "''") + "','" + Replace(consignorMan, "'", "''") + "','" + _
+                               Replace(consigneeNo, "'", "''") + "','" + Replace(consigneeName, "'", "''") + "','" + Replace(consigneeTel, "'", "''") + "','" + Replace(consigneeAddr, "'", "''") + "','" + Replace(consigneeman, "'", "''") + "','" + Replace(mem, "'", "''") + "','" + Replace(inptuser, "'", "''") + "','" + Replace(motoNo, "'", "''") + "','" + Replace(driverName, "'", "''") + "','" + _
+                               Replace(partyName, "'", "''") + "','" + Replace(driverTel, "'", "''") + "','" + Replace(motoGoTime, "'", "''") + "','" + Replace(SignTime, "'", "''") + "','" + _
+                               Replace(SignName, "'", "''") + "','" + Replace(SignMem, "'", "''") + "','" + Replace(orderState, "'", "''") + "','" & Replace(csNo, "'", "''") & "','" & Replace(csName, "'", "''") & "')"
         Dim dbop1 As New DBOP.DBOPUP.DBOPUP
 
         dbop1.Update(sqlstr)
         dbop1.close()
         dbop1.Dispose()
-    End Function
-
-    Private Function SqlText(ByVal s As String) As String
-        If s Is Nothing Then Return s
-        Return s.Replace("'", "''")
     End Function
 End Class

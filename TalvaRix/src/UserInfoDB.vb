@@ -27,7 +27,7 @@ Public Class UserInfoDB
     Public Sub Insert(ByVal code As String, ByVal cname As String, ByVal duty As String, ByVal depart As String, ByVal departCode As String, ByVal login As String, ByVal email As String, ByVal tel As String, ByVal mobile As String, ByVal mem As String, ByVal inptuser As String)
         Dim DB As DBOP.DBOP
         Dim sqlstr As String
-        sqlstr = "insert into UserInfo (code ,cname ,duty ,depart ,departCode ,login ,email ,tel ,mobile ,mem ,inptuser) values ('" & SqlText(code) & "','" & SqlText(cname) & "','" & SqlText(duty) & "','" & SqlText(depart) & "','" & SqlText(departCode) & "'," & login & ", '" & SqlText(email) & "','" & SqlText(tel) & "','" & SqlText(mobile) & "','" & SqlText(mem) & "','" & SqlText(inptuser) & "')"
+        sqlstr = "insert into UserInfo (code ,cname ,duty ,depart ,departCode ,login ,email ,tel ,mobile ,mem ,inptuser) values ('" & Replace(code, "'", "''") & "','" & Replace(cname, "'", "''") & "','" & Replace(duty, "'", "''") & "','" & Replace(depart, "'", "''") & "','" & Replace(departCode, "'", "''") & "'," & login & ", '" & Replace(email, "'", "''") & "','" & Replace(tel, "'", "''") & "','" & Replace(mobile, "'", "''") & "','" & Replace(mem, "'", "''") & "','" & Replace(inptuser, "'", "''") & "')"
 
         DB = New DBOP.DBOP
         DB.Update(sqlstr)
@@ -44,9 +44,5 @@ Public Class UserInfoDB
         DB.close()
         DB.Dispose()
     End Sub
-
-    Private Function SqlText(ByVal s As String) As String
-        Return Replace(s, "'", "''")
-    End Function
 
 End Class

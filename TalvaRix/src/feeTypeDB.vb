@@ -32,10 +32,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & SqlText(orderNo) & "',feeTypeNo='" & SqlText(feetypeNo) & "', feetypename= '" & SqlText(feetypeName) & "',  customerno ='" & SqlText(customerNo) & "' ,customername= '" & SqlText(customerName) & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & SqlText(memo) & "' ,inputperson ='" & SqlText(inputperson) & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & Replace(orderNo, "'", "''") & "',feeTypeNo='" & Replace(feetypeNo, "'", "''") & "', feetypename= '" & Replace(feetypeName, "'", "''") & "',  customerno ='" & Replace(customerNo, "'", "''") & "' ,customername= '" & Replace(customerName, "'", "''") & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & Replace(memo, "'", "''") & "' ,inputperson ='" & Replace(inputperson, "'", "''") & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & SqlText(orderNo) & "','" & SqlText(feetypeNo) & "','" & SqlText(feetypeName) & "','" & SqlText(customerNo) & "','" & SqlText(customerName) & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & SqlText(memo) & "','" & SqlText(inputperson) & "')"
+                sqlstr = "insert into  accounts (orderno,feeTypeNo,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & Replace(orderNo, "'", "''") & "','" & Replace(feetypeNo, "'", "''") & "','" & Replace(feetypeName, "'", "''") & "','" & Replace(customerNo, "'", "''") & "','" & Replace(customerName, "'", "''") & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & Replace(memo, "'", "''") & "','" & Replace(inputperson, "'", "''") & "')"
 
             End If
 
@@ -53,10 +53,10 @@ Public Class feeTypeDB
             Dim sqlstr As String
             If id.Trim.Length > 0 Then
 
-                sqlstr = "update accounts set orderno='" & SqlText(orderNo) & "', feetypeno='" & SqlText(feetypeNo) & "', feetypename= '" & SqlText(feetypeName) & "',  customerno ='" & SqlText(customerNo) & "' ,customername= '" & SqlText(customerName) & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & SqlText(memo) & "' ,inputperson ='" & SqlText(inputperson) & "'  where id=" & id & ""
+                sqlstr = "update accounts set orderno='" & Replace(orderNo, "'", "''") & "', feetypeno='" & Replace(feetypeNo, "'", "''") & "', feetypename= '" & Replace(feetypeName, "'", "''") & "',  customerno ='" & Replace(customerNo, "'", "''") & "' ,customername= '" & Replace(customerName, "'", "''") & "', debit= " & SqlNumber(debit) & ", credit= " & SqlNumber(credit) & ", memo1 ='" & Replace(memo, "'", "''") & "' ,inputperson ='" & Replace(inputperson, "'", "''") & "'  where id=" & id & ""
 
             Else
-                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & SqlText(orderNo) & "','" & SqlText(feetypeNo) & "','" & SqlText(feetypeName) & "','" & SqlText(customerNo) & "','" & SqlText(customerName) & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & SqlText(memo) & "','" & SqlText(inputperson) & "')"
+                sqlstr = "insert into  accounts (orderno,feetypeno,feetypename,customerno,customername,debit,credit,memo1,inputperson) values ('" & Replace(orderNo, "'", "''") & "','" & Replace(feetypeNo, "'", "''") & "','" & Replace(feetypeName, "'", "''") & "','" & Replace(customerNo, "'", "''") & "','" & Replace(customerName, "'", "''") & "'," & SqlNumber(debit) & "," & SqlNumber(credit) & ",'" & Replace(memo, "'", "''") & "','" & Replace(inputperson, "'", "''") & "')"
 
             End If
 
@@ -66,11 +66,6 @@ Public Class feeTypeDB
 
             MsgBox(Err.Description)
         End Try
-    End Function
-
-    Private Shared Function SqlText(ByVal s As String) As String
-        If s Is Nothing Then Return ""
-        Return s.Replace("'", "''")
     End Function
 
     Private Shared Function SqlNumber(ByVal s As String) As String
