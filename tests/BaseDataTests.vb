@@ -242,6 +242,20 @@ Public Class BaseDataTests
         Dialogs.Answers.Enqueue(DialogResult.No)
         Ui.Click(l, "b_delete")
         Assert.Equal(1, l.GV.RowCount)
+        ' 查询后刷新: 共享缓存仍是全部行, 再打开的列表 (也是选择框) 不缺行
+        TestDb.Exec("insert into CityInfo (cityname,mnemonic,type) values ('Cc','cc',0)")
+        l.s_type.Text = "助记符" : l.t_select.Text = "cc"
+        Ui.Click(l, "b_select") : Ui.Click(l, "b_refurbish")
+        Assert.Equal(2, l.GV.RowCount)
+        Dim l2 As New FormAreaList : l2.Show()
+        Assert.Equal(2, l2.GV.RowCount)
+        TestDb.Exec("insert into MotoInfo (motono,loadwt) values ('M1',5)")
+        TestDb.Exec("insert into MotoInfo (motono,loadwt) values ('M2',8)")
+        Dim m As New FormMotoList : m.Show()
+        m.s_type.Text = "承载重量" : m.t_select.Text = "8"
+        Ui.Click(m, "b_select") : Ui.Click(m, "b_refurbish")
+        Dim m2 As New FormMotoList : m2.Show()
+        Assert.Equal(2, m2.GV.RowCount)
     End Sub
 
     ' 查询: 所选字段前缀匹配; 选了字段却没填内容只提示

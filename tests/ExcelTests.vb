@@ -138,6 +138,9 @@ Public Class ExcelTests
         f.b_Preview.PerformClick()
         Assert.Equal("总数=3", String.Format(f.GV.Columns(0).SummaryItem.DisplayFormat, f.GV.Columns(0).SummaryItem.SummaryValue))
         Assert.Equal("杭州", f.GV.GetRowCellValue(1, "des"))
+        ' 再预览一次: 上次的 Excel 已退出, 这次用新的
+        f.b_Preview.PerformClick()
+        Assert.Empty(Dialogs.Messages)
         Dialogs.Answers.Enqueue(DialogResult.Yes)
         f.b_loading.PerformClick()
         Assert.Equal({"确认要导入数据吗？", "文件导入成功！"}, Dialogs.Messages.ToArray())

@@ -83,6 +83,8 @@ Public Class FormAreaList
             GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Grid.Focus()
+            ' Cleared, so a later search() fills the shared cache with the full list again.
+            selstr = ""
         Catch ex As Exception
             MsgBox(Err.Description)
             Exit Sub
@@ -185,8 +187,7 @@ Public Class FormAreaList
     Function search()
         Try
 
-            ' The result replaces the shared cache, so later loads of this form reuse it. selstr
-            ' still holds the last search filter, so Refresh keeps that filter.
+            ' The result replaces the shared cache, so later loads of this form reuse it.
             BasicTalbe.S_CityDt = da.Info("*", selstr, " order by id")
             Grid.DataSource = BasicTalbe.S_CityDt
             GV.Columns(1).SummaryItem.DisplayFormat = BasicTalbe.S_CityDt.Rows.Count

@@ -6,8 +6,8 @@ Imports TalvaRix
 ''' </summary>
 Public Class FormMotoList
     ''' <summary>
-    ''' Extra filter appended to the query: empty, or a fragment starting with " and ". It stays
-    ''' between searches, so search() reuses it on refresh.
+    ''' Extra filter appended to the query: empty, or a fragment starting with " and ". The search
+    ''' clears it after its query, so search() fills the shared cache with the full list.
     ''' </summary>
     Dim selstr As String = ""
     Public a As FormCss
@@ -107,6 +107,7 @@ Public Class FormMotoList
             Me.GV.Columns(1).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
             dt.Dispose()
             Me.Grid.Focus()
+            selstr = ""
 
         Catch ex As Exception
             MsgBox(Err.Description)

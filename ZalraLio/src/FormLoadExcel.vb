@@ -1,7 +1,7 @@
 Imports Microsoft.Vbe.Interop
 Public Class FormLoadExcel
     Inherits IxteTo.FormCss
-    Dim Ex As New Excel.Application  'EXCEL应用程序 
+    Dim Ex As Excel.Application  'EXCEL应用程序, 每次预览新建并退出
     Dim dt As New DataTable  '创建一个表
     Dim dt1 As New DataTable  '创建一个表
 
@@ -74,6 +74,7 @@ Public Class FormLoadExcel
                     Exit Sub
                 End If
             End If
+            Ex = New Excel.Application
             xlbook = Ex.Workbooks.Open(fileName)  '加载对应文件
             ' The sheets are looked up by name; a workbook without "Sheet1" and "Sheet2" throws
             ' and is reported by the handler below.
@@ -151,6 +152,7 @@ Public Class FormLoadExcel
 
 
         Catch exc As Exception
+            If Not Ex Is Nothing Then Ex.Quit()
             MsgBox("文件预览失败：" & Err.Description)
         End Try
     End Sub

@@ -43,8 +43,12 @@ Namespace Excel
             Return ActiveSheet.Range(address)
         End Function
 
+        ' A quit Excel is gone: like the COM object, this one opens nothing more.
+        Friend HasQuit As Boolean
+
         Public Sub Quit()
             books.Active = Nothing
+            HasQuit = True
         End Sub
     End Class
 
@@ -57,6 +61,7 @@ Namespace Excel
         End Sub
 
         Public Function Open(ByVal path As String) As Workbook
+            If app.HasQuit Then Throw New Runtime.InteropServices.COMException("RPC 服务器不可用。", &H800706BA)
             Using fs As New FileStream(Workbook.LocalPath(path), FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                 Active = New Workbook(WorkbookFactory.Create(fs))
             End Using
